@@ -1,0 +1,55 @@
+Partial Class fmImport
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents txImportPath As System.Windows.Forms.TextBox
+    Friend WithEvents bnImportData As System.Windows.Forms.Button
+    Friend WithEvents adraxUsrDataSet As tellador.adraxusrDataSet
+    Friend WithEvents TbSuccAdrBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TbSuccAdrTableAdapter As tellador.adraxusrDataSetTableAdapters.tbSuccAdrTableAdapter
+    Friend WithEvents TelPrivatDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TelGeschaeftDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StrasseDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PLZDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OrtDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LandKenDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PrivatDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents dgvTbSuccAdr As System.Windows.Forms.DataGridView
+    Friend WithEvents PrivatDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents lvZuord As System.Windows.Forms.ListView
+    Friend WithEvents DBFeld As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ImportFeld As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lvImport As System.Windows.Forms.ListView
+    Friend WithEvents ImportfieldHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lbImport As System.Windows.Forms.Label
+    Friend WithEvents lbZuord As System.Windows.Forms.Label
+    Friend WithEvents lbInstruct As System.Windows.Forms.Label
+    Friend WithEvents bnCancel As System.Windows.Forms.Button
+    Friend WithEvents bnZuordLoesch As System.Windows.Forms.Button
+    Friend WithEvents bnStandardZuordnung As System.Windows.Forms.Button
+    Friend WithEvents lbImportfile As System.Windows.Forms.Label
+    Friend WithEvents rbGroupSource As System.Windows.Forms.GroupBox
+    Friend WithEvents rbOutlook As System.Windows.Forms.RadioButton
+    Friend WithEvents rbFile As System.Windows.Forms.RadioButton
+    Friend WithEvents bnOpen As System.Windows.Forms.Button
+    Friend WithEvents bnPreview As System.Windows.Forms.Button
+    Friend WithEvents AdrIdDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Privat As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents SuchbegriffDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents FirmaDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AnredeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents NachnameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SuffixDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VornameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents WeitereVornamenDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TitelDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StrasseGeschaeftDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StrasseGeschaeft2DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StrasseGeschaeft3DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RegionGeschaeftDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PLZGeschaeftDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents OrtGeschaeftDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LandGeschaeftDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StrassePrivatDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StrassePrivat2DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

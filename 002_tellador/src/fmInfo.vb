@@ -1,0 +1,15 @@
+Option Explicit On
+
+Public Class fmInfo
+    Private Sub fmInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub bnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnOK.Click
+        Me.Close()
+    End Sub
+
+    Private Sub txBuild_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txBuild.TextChanged
+
+    End Sub
+End Class
