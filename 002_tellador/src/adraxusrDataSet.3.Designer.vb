@@ -830,7 +830,7 @@ Partial Public Class adraxusrDataSet
         Public Event tbSuccAdrRowDeleted As tbSuccAdrRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub AddtbSuccAdrRow(ByVal row As tbSuccAdrRow)
+        Public Overloads Sub AddtbSuccAdrRow(ByVal row As tbSuccAdrRow)
             Me.Rows.Add(row)
         End Sub
         

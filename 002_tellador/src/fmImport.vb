@@ -103,10 +103,6 @@ Partial Public Class fmImport
     Friend WithEvents ISDNDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents PartnerDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    ''' <summary>
-    ''' The explicit initializer is needed because Outlook is the first enum member. An
-    ''' uninitialised field of this type would read as Outlook, not Undefined.
-    ''' </summary>
     Private ImportQ As ImportQuelle = ImportQuelle.Undefined
 
     ''' <summary>
@@ -124,17 +120,6 @@ Partial Public Class fmImport
     ''' Both counters start at 0 and are Integer, so their range ends at 2,147,483,647.
     ''' </summary>
     Private lCountIn, lCountOut As Integer
-
-    ''' <summary>
-    ''' Underlying values follow declaration order: Outlook = 0, Undefined = 1, Datei = 2. Inserting
-    ''' or reordering members changes these numbers for any code that compares or stores them as
-    ''' integers.
-    ''' </summary>
-    Enum ImportQuelle
-        Outlook
-        Undefined
-        Datei
-    End Enum
 
     ''' <summary>
     ''' This table is kept separate from InDT, so filling or clearing the preview does not change
