@@ -5,6 +5,10 @@ Namespace My
         ' Die Verbindungszeichenfolgen werden bei jedem Start aus Ordner und Dateiname gebildet,
         ' damit ein verschobener oder umbenannter Datenbestand nach dem Neustart gefunden wird.
         Private Sub MySettings_SettingsLoaded(ByVal sender As Object, ByVal e As System.Configuration.SettingsLoadedEventArgs) Handles Me.SettingsLoaded
+            SetConnectionStrings()
+        End Sub
+
+        Friend Sub SetConnectionStrings()
             Dim strDataDir As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "tellador")
             If Me.adraxUsrDBDir.Length = 0 Then Me.adraxUsrDBDir = strDataDir
             If Me.garriMexDbDir.Length = 0 Then Me.garriMexDbDir = strDataDir
