@@ -63,6 +63,22 @@ Module QsNNamenFunktionen
     Private srmax As System.IO.StreamWriter
 
     Public Sub SetMaxLength(ByRef formular As Form)
+        SetMaxLength(formular.Controls)
+    End Sub
 
+    'MaxLength der an Tabellenspalten gebundenen Text- und Kombinationsfelder aus der Spaltenlaenge setzen
+    Private Sub SetMaxLength(ByVal ctls As Control.ControlCollection)
+        For Each ctl As Control In ctls
+            Dim b As Binding = ctl.DataBindings("Text")
+            If b IsNot Nothing AndAlso TypeOf b.DataSource Is BindingSource AndAlso TypeOf CType(b.DataSource, BindingSource).List Is DataView Then
+                Dim dt As DataTable = CType(CType(b.DataSource, BindingSource).List, DataView).Table
+                Dim strField As String = b.BindingMemberInfo.BindingField
+                If dt.Columns.Contains(strField) AndAlso dt.Columns(strField).MaxLength > 0 Then
+                    If TypeOf ctl Is TextBoxBase Then CType(ctl, TextBoxBase).MaxLength = dt.Columns(strField).MaxLength
+                    If TypeOf ctl Is ComboBox Then CType(ctl, ComboBox).MaxLength = dt.Columns(strField).MaxLength
+                End If
+            End If
+            SetMaxLength(ctl.Controls)
+        Next
     End Sub
 End Module
