@@ -1,0 +1,47 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Gemeinsame Hilfen der Tests: eigene Datenbanken in einem Temp-Ordner, Antworten auf modale Dialoge.
+Public Module TestUtil
+
+    ' Beide Datenbankordner auf einen neuen Temp-Ordner, Datenbanken dort durch den DatabaseService des Programms.
+    Public Function UseTempData() As String
+        Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath(), "tellador-test-" & Guid.NewGuid.ToString("N"))
+        IO.Directory.CreateDirectory(strDir)
+        With Global.tellador.My.MySettings.Default
+            .adraxUsrDBDir = strDir
+            .garriMexDbDir = strDir
+            .SetConnectionStrings()
+        End With
+        Dim booNeeded As Boolean
+        Assert.True(Global.tellador.DatabaseService(False, booNeeded))
+        Return strDir
+    End Function
+
+    ' Fuehrt action aus; jeder modale Dialog, der dabei aufgeht, wird mit answer geschlossen. Liefert die Texte der Dialoge.
+    Public Function AnswerDialogs(ByVal answer As DialogResult, ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
+        Using t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If f.Modal AndAlso Not known.Contains(f) Then
+                                           known.Add(f)
+                                           texts.Add(DialogText(f))
+                                           f.DialogResult = answer
+                                       End If
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return texts
+    End Function
+
+    ' Text einer MessageBox (Monos MessageBoxForm haelt ihn in msgbox_text), sonst der Fenstertitel
+    Private Function DialogText(ByVal f As Form) As String
+        Dim fi = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If fi IsNot Nothing Then Return CStr(fi.GetValue(f))
+        Return f.Name
+    End Function
+
+End Module
