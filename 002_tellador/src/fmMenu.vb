@@ -87,6 +87,7 @@ Public Class fmMenu
                         strSer = ""
                         If fcCheckLicense(strMsg, strSer) = False Then
                             Me.Close()
+                            Exit Sub
                         End If
 
                     End If
