@@ -175,7 +175,7 @@ Public Class fmAdrEingabe
                 Zeile(intI) = Zeile(intI).Substring(0, 50)
             End If
             If intI > 0 Then
-                tbStrasse.Text &= ""
+                tbStrasse.Text &= vbCrLf
             End If
             tbStrasse.Text &= Zeile(intI)
         Next

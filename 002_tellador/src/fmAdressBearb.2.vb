@@ -64,7 +64,7 @@ Partial Public Class fmAdressBearb
             Me.TbSuccAdrTableAdapter.Fill(Me.adraxUsrDataSet.tbSuccAdr)
 
             bAddingNew = False
-            Call SetzeButtons()
+            Call SetButtons()
             'Positionieren im tbSuccAdr
             Call SetzUsrValue()
             DataGridView1.ForeColor = Color.Black
@@ -85,6 +85,12 @@ Partial Public Class fmAdressBearb
             Me.Close()
         End Try
 
+    End Sub
+
+    ' Positionieren im tbSuccAdr: nach Suchbegriff sortiert auf den ersten Eintrag
+    Private Sub SetzUsrValue()
+        Me.DataGridView1.Sort(SuchbegriffDataGridViewTextBoxColumn, System.ComponentModel.ListSortDirection.Ascending)
+        Me.TbSuccAdrBindingSource.MoveFirst()
     End Sub
 
     Private Sub UserForm_Unload(ByVal sender As System.Object, _

@@ -41,7 +41,7 @@ Partial Public Class fmAdressBearb
           ' if new adr is added, -1 is returned because ChangeUser is not yet set.
           iRow = -1
           For i = 0 To Me.DataGridView1.Rows.Count - 1
-            If Me.DataGridView1.Rows(i).Cells("AdrId").Value = drCurrentRow.Item("DŠɱ͋ѥ") Then
+            If Me.DataGridView1.Rows(i).Cells("AdrIdDataGridViewTextBoxColumn").Value = drCurrentRow.Item("DŠɱ͋ѥ") Then
               ' return AdrID of modified dataset row as integer
               iRow = i
               Exit For
@@ -52,11 +52,11 @@ Partial Public Class fmAdressBearb
           If iRow > -1 Then
             Select Case drCurrentRow.RowState
               Case DataRowState.Added
-                Me.DataGridView1.Rows(iRow).Cells("ChangeDat").Value = Now()
-                Me.DataGridView1.Rows(iRow).Cells("ChangeUsr").Value = strUsr
+                Me.DataGridView1.Rows(iRow).Cells("AnlageDatDataGridViewTextBoxColumn").Value = Now()
+                Me.DataGridView1.Rows(iRow).Cells("AnlageUsrDataGridViewTextBoxColumn").Value = strUsr
               Case DataRowState.Modified
-                Me.DataGridView1.Rows(iRow).Cells("AddDat").Value = Now()
-                Me.DataGridView1.Rows(iRow).Cells("AddUsr").Value = strUsr
+                Me.DataGridView1.Rows(iRow).Cells("AenderDatDataGridViewTextBoxColumn").Value = Now()
+                Me.DataGridView1.Rows(iRow).Cells("AenderUsrDataGridViewTextBoxColumn").Value = strUsr
             End Select
           End If
         Next
@@ -124,9 +124,9 @@ Partial Public Class fmAdressBearb
         End If
         Me.DataGridView1.Focus()
       Catch OleException As OleDbException
-        MsgBox("")
+        MsgBox(OleException.Message)
       Catch ex As Exception
-        MsgBox("")
+        MsgBox(ex.Message)
       End Try
     End If ' vbNo: no pressing of any but "Yes"-Button does cancel the deletion (for beginners)
   End Sub
@@ -138,10 +138,10 @@ Partial Public Class fmAdressBearb
 
   Private Sub SetNumberFields()
     ComposeName()
-    SetTelefonFields(cbTelefon1, tbTelefon1)
-    SetTelefonFields(cbTelefon2, tbTelefon2)
-    SetTelefonFields(cbTelefon3, tbTelefon3)
-    SetTelefonFields(cbTelefon4, tbTelefon4)
+    sSetTelCmb(cbTelefon1, tbTelefon1)
+    sSetTelCmb(cbTelefon2, tbTelefon2)
+    sSetTelCmb(cbTelefon3, tbTelefon3)
+    sSetTelCmb(cbTelefon4, tbTelefon4)
     ShowAdrAsFullAdr()
   End Sub
 
@@ -187,7 +187,7 @@ Partial Public Class fmAdressBearb
     End If
   End Sub
 
-  Private Sub CreateQuicknameClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub CreateQuicknameClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbName.DoubleClick
     fmNamEingabe.ShowDialog()
     ComposeName()
     Dim len As Integer = Me.SuchbegriffComboBox.Text.Length

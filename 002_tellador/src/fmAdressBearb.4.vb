@@ -53,7 +53,8 @@ Partial Public Class fmAdressBearb
         Next
     End Sub
 
-    Private Sub TbSuccAdrDataTable()   ' DataComboBoxen füllen
+    Private Sub SetAdressinfo()   ' DataComboBoxen füllen
+        If pArrTelefonTextBoxen Is Nothing Then Exit Sub
 
         Dim arrAllCombos As New ArrayList
         Dim arrUnsuedCombos As New ArrayList
@@ -270,7 +271,7 @@ Partial Public Class fmAdressBearb
                 End Try
         End Select
 
-        bGetVisibilty()
+        SetControlsVisibility()
         sfillDataGridView()
     End Sub
 
@@ -278,7 +279,7 @@ Partial Public Class fmAdressBearb
         TSFilterComboBox.Text = ""
         TbSuccAdrBindingSource.Filter = ""
         DataGridView1.ForeColor = Color.Black
-        bGetVisibilty()
+        SetControlsVisibility()
         sfillDataGridView()
     End Sub
 
@@ -319,7 +320,12 @@ Partial Public Class fmAdressBearb
         DataGridView1.Enabled = visFlag
     End Sub
 
-    Private Sub TSStartAddModeItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SetButtons()
+        bBindingNavigator()
+        SetControlsVisibility()
+    End Sub
+
+    Private Sub TSStartAddModeItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TSStartAddModeItem.Click
         bAddMode = True
         TSAddNewItem.PerformClick()
     End Sub
@@ -340,6 +346,11 @@ Partial Public Class fmAdressBearb
 
     Private Sub fmAdressBearb_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         sfillDataGridView()
+    End Sub
+
+    ' Detailfelder nach geänderter Zeilenmenge (Filter, Anzeigen) auf den aktuellen Eintrag setzen
+    Private Sub sfillDataGridView()
+        If TbSuccAdrBindingSource.Count > 0 Then SetAllFields()
     End Sub
 
 End Class

@@ -2085,6 +2085,7 @@ Partial Class fmAdressBearb
         resources.ApplyResources(Me.WeitereRegionTextBox, "WeitereRegionTextBox")
         Me.WeitereRegionTextBox.BackgroundImage = Nothing
         Me.WeitereRegionTextBox.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.WeitereRegionTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TbSuccAdrBindingSource, "WeitereRegion", True))
         Me.WeitereRegionTextBox.Font = Nothing
         Me.WeitereRegionTextBox.Name = "WeitereRegionTextBox"
         Me.WeitereRegionTextBox.ReadOnly = True

@@ -1,7 +1,7 @@
 Partial Public Class fmAdressLoesch
     Inherits System.Windows.Forms.Form
 
-    Private Sub TbSuccAdrBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TbSuccAdrBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbSuccAdrBindingNavigatorSaveItem.Click
 
         Try
             Me.Validate()
@@ -44,7 +44,7 @@ Partial Public Class fmAdressLoesch
 
     End Sub
 
-    Private Sub BindingNavigatorDeleteCustomItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BindingNavigatorDeleteCustomItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteCustomItem.Click
 
         Dim Row As System.Windows.Forms.DataGridViewRow
         Dim DlgRes As MsgBoxResult
@@ -52,7 +52,7 @@ Partial Public Class fmAdressLoesch
             DlgRes = MsgBox(String.Format(m.strConfirmDeleteMultiQuest, vbCr & vbLf), MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, String.Format(m.strConfirmDelete))
             If (DlgRes = MsgBoxResult.Yes) Then
                 For Each Row In Me.DataGridView1.SelectedRows
-                    Me.DataGridView1.Rows.Remove(Row)
+                    Me.TbSuccAdrBindingSource.Remove(Row.DataBoundItem)
                 Next
             End If
         End If

@@ -7,7 +7,7 @@ Imports tellador.AdraxSubs
 Partial Public Class fmAdressLoesch
     Inherits System.Windows.Forms.Form
 
-    Private Sub ToolStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripFilterButton.Click
         Dim sb As New System.Text.StringBuilder
         Dim f As String = ToolStripFilterComboBox.Text
         Select Case f.Length
@@ -18,9 +18,9 @@ Partial Public Class fmAdressLoesch
         Dim Sets As New adraxusrDataSet.tbSuccAdrDataTable
         Dim count As Short = 0
         For Each datc As DataColumn In Sets.Columns
-            If datc.DataType.Name = "" Or datc.DataType.Name = "" Then Continue For
+            If datc.DataType.Name = "Boolean" Or datc.DataType.Name = "Boolean?" Then Continue For
             Select Case datc.DataType.Name
-                Case ""
+                Case "String"
                     If count > 0 Then
                         sb.Append("' OR ")
                     End If
@@ -46,19 +46,19 @@ Partial Public Class fmAdressLoesch
 
     End Sub
 
-    Private Sub PersormClearFilter(sender As System.Object, e As System.EventArgs)
+    Private Sub PersormClearFilter(sender As System.Object, e As System.EventArgs) Handles ToolStripShowAllButton.Click
         ToolStripFilterComboBox.Text = ""
         TbSuccAdrBindingSource.Filter = ""
         DataGridView1.ForeColor = Color.Black
     End Sub
 
-    Private Sub CheckTextToInsert(sender As Object, e As System.ComponentModel.CancelEventArgs)
+    Private Sub CheckTextToInsert(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles ToolStripFilterComboBox.Validating
         Dim itemnr As Integer = ToolStripFilterComboBox.FindStringExact(ToolStripFilterComboBox.Text)
         If itemnr = -1 Then
             ToolStripFilterComboBox.Items.Add(ToolStripFilterComboBox.Text)
         End If
     End Sub
-    Private Sub enterPerformClick(sender As System.Object, e As System.EventArgs)
+    Private Sub enterPerformClick(sender As System.Object, e As System.EventArgs) Handles bnFilter2.Click
         ToolStripFilterButton.PerformClick()
     End Sub
 End Class

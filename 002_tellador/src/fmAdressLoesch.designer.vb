@@ -1312,7 +1312,7 @@ Partial Class fmAdressLoesch
         Me.Controls.Add(Me.TbSuccAdrBindingNavigator)
         Me.Controls.Add(Me.bnFilter2)
         Me.KeyPreview = True
-        Me.Name = ""
+        Me.Name = "fmAdressLoesch"
         CType(Me.TbSuccAdrBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TbSuccAdrBindingNavigator.ResumeLayout(False)
         Me.TbSuccAdrBindingNavigator.PerformLayout()
