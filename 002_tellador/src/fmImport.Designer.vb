@@ -113,17 +113,17 @@ Partial Class fmImport
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.FileName = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         '
         'txImportPath
         '
-        resources.ApplyResources(Me.txImportPath, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.txImportPath.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.txImportPath, "txImportPath")
+        Me.txImportPath.Name = "txImportPath"
         '
         'bnImportData
         '
-        resources.ApplyResources(Me.bnImportData, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.bnImportData.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.bnImportData, "bnImportData")
+        Me.bnImportData.Name = "bnImportData"
         Me.bnImportData.UseVisualStyleBackColor = True
         '
         'dgvTbSuccAdr
@@ -134,634 +134,634 @@ Partial Class fmImport
         Me.dgvTbSuccAdr.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgvTbSuccAdr.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AdrIdDataGridViewTextBoxColumn, Me.Privat, Me.SuchbegriffDataGridViewTextBoxColumn, Me.FirmaDataGridViewTextBoxColumn, Me.AnredeDataGridViewTextBoxColumn, Me.NachnameDataGridViewTextBoxColumn, Me.SuffixDataGridViewTextBoxColumn, Me.VornameDataGridViewTextBoxColumn, Me.WeitereVornamenDataGridViewTextBoxColumn, Me.TitelDataGridViewTextBoxColumn, Me.StrasseGeschaeftDataGridViewTextBoxColumn, Me.StrasseGeschaeft2DataGridViewTextBoxColumn, Me.StrasseGeschaeft3DataGridViewTextBoxColumn, Me.RegionGeschaeftDataGridViewTextBoxColumn, Me.PLZGeschaeftDataGridViewTextBoxColumn, Me.OrtGeschaeftDataGridViewTextBoxColumn, Me.LandGeschaeftDataGridViewTextBoxColumn, Me.StrassePrivatDataGridViewTextBoxColumn, Me.StrassePrivat2DataGridViewTextBoxColumn, Me.StrassePrivat3DataGridViewTextBoxColumn, Me.RegionPrivatDataGridViewTextBoxColumn, Me.PLZPrivatDataGridViewTextBoxColumn, Me.OrtPrivatDataGridViewTextBoxColumn, Me.LandPrivatDataGridViewTextBoxColumn, Me.WeitereStrasseDataGridViewTextBoxColumn, Me.WeitereStrasse2DataGridViewTextBoxColumn, Me.WeitereStrasse3DataGridViewTextBoxColumn, Me.WeitereRegionDataGridViewTextBoxColumn, Me.WeiterePLZDataGridViewTextBoxColumn, Me.WeitererOrtDataGridViewTextBoxColumn, Me.WeiteresLandDataGridViewTextBoxColumn, Me.AbteilungDataGridViewTextBoxColumn, Me.PositionDataGridViewTextBoxColumn, Me.VorgesetzterDataGridViewTextBoxColumn, Me.TelefonPrivatDataGridViewTextBoxColumn, Me.TelefonPrivat2DataGridViewTextBoxColumn, Me.FaxPrivatDataGridViewTextBoxColumn, Me.TelefonGeschaeftDataGridViewTextBoxColumn, Me.TelefonGeschaeft2DataGridViewTextBoxColumn, Me.TelefonZentraleGeschaeftDataGridViewTextBoxColumn, Me.FaxGeschaeftDataGridViewTextBoxColumn, Me.TelefonAssistentDataGridViewTextBoxColumn, Me.WeiteresFaxDataGridViewTextBoxColumn, Me.WeiteresTelefonDataGridViewTextBoxColumn, Me.MobiltelefonDataGridViewTextBoxColumn, Me.Mobiltelefon2DataGridViewTextBoxColumn, Me.PagerDataGridViewTextBoxColumn, Me.AutotelefonDataGridViewTextBoxColumn, Me.Benutzer1DataGridViewTextBoxColumn, Me.Benutzer2DataGridViewTextBoxColumn, Me.Benutzer3DataGridViewTextBoxColumn, Me.Benutzer4DataGridViewTextBoxColumn, Me.BerufDataGridViewTextBoxColumn, Me.EmailAdresseDataGridViewTextBoxColumn, Me.Email2AdresseDataGridViewTextBoxColumn, Me.Email3AdresseDataGridViewTextBoxColumn, Me.InitialenDataGridViewTextBoxColumn, Me.GeburtstagDataGridViewTextBoxColumn, Me.GeschlechtDataGridViewTextBoxColumn, Me.JahrestagDataGridViewTextBoxColumn, Me.HobbyDataGridViewTextBoxColumn, Me.KinderDataGridViewTextBoxColumn, Me.PostfachPLZGeschaeftDataGridViewTextBoxColumn, Me.PostfachGeschaeftDataGridViewTextBoxColumn, Me.PostfachPLZPrivatDataGridViewTextBoxColumn, Me.PostfachPrivatDataGridViewTextBoxColumn, Me.PrioritaetDataGridViewTextBoxColumn, Me.SpracheDataGridViewTextBoxColumn, Me.WebseiteDataGridViewTextBoxColumn, Me.VertraulichkeitDataGridViewTextBoxColumn, Me.HauptTelefonDataGridViewTextBoxColumn, Me.ISDNDataGridViewTextBoxColumn, Me.PartnerDataGridViewTextBoxColumn})
         Me.dgvTbSuccAdr.DataSource = Me.TbSuccAdrBindingSource
-        resources.ApplyResources(Me.dgvTbSuccAdr, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.dgvTbSuccAdr.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.dgvTbSuccAdr, "dgvTbSuccAdr")
+        Me.dgvTbSuccAdr.Name = "dgvTbSuccAdr"
         Me.dgvTbSuccAdr.ReadOnly = True
         Me.dgvTbSuccAdr.TabStop = False
         '
         'Privat
         '
-        Me.Privat.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.Privat, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.Privat.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.Privat.DataPropertyName = "Privat"
+        resources.ApplyResources(Me.Privat, "Privat")
+        Me.Privat.Name = "Privat"
         Me.Privat.ReadOnly = True
         '
         'StrasseGeschaeft3DataGridViewTextBoxColumn
         '
-        Me.StrasseGeschaeft3DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.StrasseGeschaeft3DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.StrasseGeschaeft3DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.StrasseGeschaeft3DataGridViewTextBoxColumn.DataPropertyName = "StrasseGeschaeft3"
+        resources.ApplyResources(Me.StrasseGeschaeft3DataGridViewTextBoxColumn, "StrasseGeschaeft3DataGridViewTextBoxColumn")
+        Me.StrasseGeschaeft3DataGridViewTextBoxColumn.Name = "StrasseGeschaeft3DataGridViewTextBoxColumn"
         Me.StrasseGeschaeft3DataGridViewTextBoxColumn.ReadOnly = True
         '
         'StrassePrivat3DataGridViewTextBoxColumn
         '
-        Me.StrassePrivat3DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.StrassePrivat3DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.StrassePrivat3DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.StrassePrivat3DataGridViewTextBoxColumn.DataPropertyName = "StrassePrivat3"
+        resources.ApplyResources(Me.StrassePrivat3DataGridViewTextBoxColumn, "StrassePrivat3DataGridViewTextBoxColumn")
+        Me.StrassePrivat3DataGridViewTextBoxColumn.Name = "StrassePrivat3DataGridViewTextBoxColumn"
         Me.StrassePrivat3DataGridViewTextBoxColumn.ReadOnly = True
         '
         'WeitereStrasse2DataGridViewTextBoxColumn
         '
-        Me.WeitereStrasse2DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WeitereStrasse2DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WeitereStrasse2DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WeitereStrasse2DataGridViewTextBoxColumn.DataPropertyName = "WeitereStrasse2"
+        resources.ApplyResources(Me.WeitereStrasse2DataGridViewTextBoxColumn, "WeitereStrasse2DataGridViewTextBoxColumn")
+        Me.WeitereStrasse2DataGridViewTextBoxColumn.Name = "WeitereStrasse2DataGridViewTextBoxColumn"
         Me.WeitereStrasse2DataGridViewTextBoxColumn.ReadOnly = True
         '
         'WeitereStrasse3DataGridViewTextBoxColumn
         '
-        Me.WeitereStrasse3DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WeitereStrasse3DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WeitereStrasse3DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WeitereStrasse3DataGridViewTextBoxColumn.DataPropertyName = "WeitereStrasse3"
+        resources.ApplyResources(Me.WeitereStrasse3DataGridViewTextBoxColumn, "WeitereStrasse3DataGridViewTextBoxColumn")
+        Me.WeitereStrasse3DataGridViewTextBoxColumn.Name = "WeitereStrasse3DataGridViewTextBoxColumn"
         Me.WeitereStrasse3DataGridViewTextBoxColumn.ReadOnly = True
         '
         'HauptTelefonDataGridViewTextBoxColumn
         '
-        Me.HauptTelefonDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.HauptTelefonDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.HauptTelefonDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.HauptTelefonDataGridViewTextBoxColumn.DataPropertyName = "HauptTelefon"
+        resources.ApplyResources(Me.HauptTelefonDataGridViewTextBoxColumn, "HauptTelefonDataGridViewTextBoxColumn")
+        Me.HauptTelefonDataGridViewTextBoxColumn.Name = "HauptTelefonDataGridViewTextBoxColumn"
         Me.HauptTelefonDataGridViewTextBoxColumn.ReadOnly = True
         '
         'ISDNDataGridViewTextBoxColumn
         '
-        Me.ISDNDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.ISDNDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.ISDNDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.ISDNDataGridViewTextBoxColumn.DataPropertyName = "ISDN"
+        resources.ApplyResources(Me.ISDNDataGridViewTextBoxColumn, "ISDNDataGridViewTextBoxColumn")
+        Me.ISDNDataGridViewTextBoxColumn.Name = "ISDNDataGridViewTextBoxColumn"
         Me.ISDNDataGridViewTextBoxColumn.ReadOnly = True
         '
         'PartnerDataGridViewTextBoxColumn
         '
-        Me.PartnerDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.PartnerDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.PartnerDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.PartnerDataGridViewTextBoxColumn.DataPropertyName = "Partner"
+        resources.ApplyResources(Me.PartnerDataGridViewTextBoxColumn, "PartnerDataGridViewTextBoxColumn")
+        Me.PartnerDataGridViewTextBoxColumn.Name = "PartnerDataGridViewTextBoxColumn"
         Me.PartnerDataGridViewTextBoxColumn.ReadOnly = True
         '
         'lvZuord
         '
         Me.lvZuord.AllowDrop = True
         Me.lvZuord.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.DBFeld, Me.ImportFeld})
-        resources.ApplyResources(Me.lvZuord, Global.Microsoft.VisualBasic.ChrW(0))
+        resources.ApplyResources(Me.lvZuord, "lvZuord")
         Me.lvZuord.MultiSelect = False
-        Me.lvZuord.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lvZuord.Name = "lvZuord"
         Me.lvZuord.UseCompatibleStateImageBehavior = False
         Me.lvZuord.View = System.Windows.Forms.View.Details
         '
         'DBFeld
         '
-        resources.ApplyResources(Me.DBFeld, Global.Microsoft.VisualBasic.ChrW(0))
+        resources.ApplyResources(Me.DBFeld, "DBFeld")
         '
         'ImportFeld
         '
-        resources.ApplyResources(Me.ImportFeld, Global.Microsoft.VisualBasic.ChrW(0))
+        resources.ApplyResources(Me.ImportFeld, "ImportFeld")
         '
         'lvImport
         '
         Me.lvImport.AllowDrop = True
         Me.lvImport.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.Importfield})
-        resources.ApplyResources(Me.lvImport, Global.Microsoft.VisualBasic.ChrW(0))
+        resources.ApplyResources(Me.lvImport, "lvImport")
         Me.lvImport.MultiSelect = False
-        Me.lvImport.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.lvImport.Name = "lvImport"
         Me.lvImport.UseCompatibleStateImageBehavior = False
         Me.lvImport.View = System.Windows.Forms.View.Details
         '
         'Importfield
         '
-        resources.ApplyResources(Me.Importfield, Global.Microsoft.VisualBasic.ChrW(0))
+        resources.ApplyResources(Me.Importfield, "Importfield")
         '
         'lbImport
         '
-        resources.ApplyResources(Me.lbImport, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.lbImport.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.lbImport, "lbImport")
+        Me.lbImport.Name = "lbImport"
         '
         'lbZuord
         '
-        resources.ApplyResources(Me.lbZuord, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.lbZuord.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.lbZuord, "lbZuord")
+        Me.lbZuord.Name = "lbZuord"
         '
         'lbInstruct
         '
-        resources.ApplyResources(Me.lbInstruct, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.lbInstruct.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.lbInstruct, "lbInstruct")
+        Me.lbInstruct.Name = "lbInstruct"
         '
         'bnCancel
         '
-        resources.ApplyResources(Me.bnCancel, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.bnCancel.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.bnCancel, "bnCancel")
+        Me.bnCancel.Name = "bnCancel"
         Me.bnCancel.UseVisualStyleBackColor = True
         '
         'bnZuordLoesch
         '
-        resources.ApplyResources(Me.bnZuordLoesch, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.bnZuordLoesch.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.bnZuordLoesch, "bnZuordLoesch")
+        Me.bnZuordLoesch.Name = "bnZuordLoesch"
         Me.bnZuordLoesch.UseVisualStyleBackColor = True
         '
         'bnStandardZuordnung
         '
-        resources.ApplyResources(Me.bnStandardZuordnung, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.bnStandardZuordnung.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.bnStandardZuordnung, "bnStandardZuordnung")
+        Me.bnStandardZuordnung.Name = "bnStandardZuordnung"
         Me.bnStandardZuordnung.UseVisualStyleBackColor = True
         '
         'lbImportfile
         '
-        resources.ApplyResources(Me.lbImportfile, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.lbImportfile.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.lbImportfile, "lbImportfile")
+        Me.lbImportfile.Name = "lbImportfile"
         '
         'rbGroupSource
         '
         Me.rbGroupSource.Controls.Add(Me.rbOutlook)
         Me.rbGroupSource.Controls.Add(Me.rbFile)
-        resources.ApplyResources(Me.rbGroupSource, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.rbGroupSource.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.rbGroupSource, "rbGroupSource")
+        Me.rbGroupSource.Name = "rbGroupSource"
         Me.rbGroupSource.TabStop = False
         '
         'rbOutlook
         '
-        resources.ApplyResources(Me.rbOutlook, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.rbOutlook.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.rbOutlook, "rbOutlook")
+        Me.rbOutlook.Name = "rbOutlook"
         Me.rbOutlook.UseVisualStyleBackColor = True
         '
         'rbFile
         '
-        resources.ApplyResources(Me.rbFile, Global.Microsoft.VisualBasic.ChrW(0))
+        resources.ApplyResources(Me.rbFile, "rbFile")
         Me.rbFile.Checked = True
-        Me.rbFile.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.rbFile.Name = "rbFile"
         Me.rbFile.TabStop = True
         Me.rbFile.UseVisualStyleBackColor = True
         '
         'bnOpen
         '
-        resources.ApplyResources(Me.bnOpen, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.bnOpen.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.bnOpen, "bnOpen")
+        Me.bnOpen.Name = "bnOpen"
         Me.bnOpen.UseVisualStyleBackColor = True
         '
         'bnPreview
         '
-        resources.ApplyResources(Me.bnPreview, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.bnPreview.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        resources.ApplyResources(Me.bnPreview, "bnPreview")
+        Me.bnPreview.Name = "bnPreview"
         Me.bnPreview.UseVisualStyleBackColor = True
         '
         'AdrIdDataGridViewTextBoxColumn
         '
-        Me.AdrIdDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.AdrIdDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.AdrIdDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.AdrIdDataGridViewTextBoxColumn.DataPropertyName = "AdrId"
+        resources.ApplyResources(Me.AdrIdDataGridViewTextBoxColumn, "AdrIdDataGridViewTextBoxColumn")
+        Me.AdrIdDataGridViewTextBoxColumn.Name = "AdrIdDataGridViewTextBoxColumn"
         Me.AdrIdDataGridViewTextBoxColumn.ReadOnly = True
         '
         'SuchbegriffDataGridViewTextBoxColumn
         '
-        Me.SuchbegriffDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.SuchbegriffDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.SuchbegriffDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.SuchbegriffDataGridViewTextBoxColumn.DataPropertyName = "Suchbegriff"
+        resources.ApplyResources(Me.SuchbegriffDataGridViewTextBoxColumn, "SuchbegriffDataGridViewTextBoxColumn")
+        Me.SuchbegriffDataGridViewTextBoxColumn.Name = "SuchbegriffDataGridViewTextBoxColumn"
         Me.SuchbegriffDataGridViewTextBoxColumn.ReadOnly = True
         '
         'FirmaDataGridViewTextBoxColumn
         '
-        Me.FirmaDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.FirmaDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.FirmaDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.FirmaDataGridViewTextBoxColumn.DataPropertyName = "Firma"
+        resources.ApplyResources(Me.FirmaDataGridViewTextBoxColumn, "FirmaDataGridViewTextBoxColumn")
+        Me.FirmaDataGridViewTextBoxColumn.Name = "FirmaDataGridViewTextBoxColumn"
         Me.FirmaDataGridViewTextBoxColumn.ReadOnly = True
         '
         'AnredeDataGridViewTextBoxColumn
         '
-        Me.AnredeDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.AnredeDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.AnredeDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.AnredeDataGridViewTextBoxColumn.DataPropertyName = "Anrede"
+        resources.ApplyResources(Me.AnredeDataGridViewTextBoxColumn, "AnredeDataGridViewTextBoxColumn")
+        Me.AnredeDataGridViewTextBoxColumn.Name = "AnredeDataGridViewTextBoxColumn"
         Me.AnredeDataGridViewTextBoxColumn.ReadOnly = True
         '
         'NachnameDataGridViewTextBoxColumn
         '
-        Me.NachnameDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.NachnameDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.NachnameDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.NachnameDataGridViewTextBoxColumn.DataPropertyName = "Nachname"
+        resources.ApplyResources(Me.NachnameDataGridViewTextBoxColumn, "NachnameDataGridViewTextBoxColumn")
+        Me.NachnameDataGridViewTextBoxColumn.Name = "NachnameDataGridViewTextBoxColumn"
         Me.NachnameDataGridViewTextBoxColumn.ReadOnly = True
         '
         'SuffixDataGridViewTextBoxColumn
         '
-        Me.SuffixDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.SuffixDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.SuffixDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.SuffixDataGridViewTextBoxColumn.DataPropertyName = "Suffix"
+        resources.ApplyResources(Me.SuffixDataGridViewTextBoxColumn, "SuffixDataGridViewTextBoxColumn")
+        Me.SuffixDataGridViewTextBoxColumn.Name = "SuffixDataGridViewTextBoxColumn"
         Me.SuffixDataGridViewTextBoxColumn.ReadOnly = True
         '
         'VornameDataGridViewTextBoxColumn
         '
-        Me.VornameDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.VornameDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.VornameDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.VornameDataGridViewTextBoxColumn.DataPropertyName = "Vorname"
+        resources.ApplyResources(Me.VornameDataGridViewTextBoxColumn, "VornameDataGridViewTextBoxColumn")
+        Me.VornameDataGridViewTextBoxColumn.Name = "VornameDataGridViewTextBoxColumn"
         Me.VornameDataGridViewTextBoxColumn.ReadOnly = True
         '
         'WeitereVornamenDataGridViewTextBoxColumn
         '
-        Me.WeitereVornamenDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WeitereVornamenDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WeitereVornamenDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WeitereVornamenDataGridViewTextBoxColumn.DataPropertyName = "WeitereVornamen"
+        resources.ApplyResources(Me.WeitereVornamenDataGridViewTextBoxColumn, "WeitereVornamenDataGridViewTextBoxColumn")
+        Me.WeitereVornamenDataGridViewTextBoxColumn.Name = "WeitereVornamenDataGridViewTextBoxColumn"
         Me.WeitereVornamenDataGridViewTextBoxColumn.ReadOnly = True
         '
         'TitelDataGridViewTextBoxColumn
         '
-        Me.TitelDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.TitelDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.TitelDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.TitelDataGridViewTextBoxColumn.DataPropertyName = "Titel"
+        resources.ApplyResources(Me.TitelDataGridViewTextBoxColumn, "TitelDataGridViewTextBoxColumn")
+        Me.TitelDataGridViewTextBoxColumn.Name = "TitelDataGridViewTextBoxColumn"
         Me.TitelDataGridViewTextBoxColumn.ReadOnly = True
         '
         'StrasseGeschaeftDataGridViewTextBoxColumn
         '
-        Me.StrasseGeschaeftDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.StrasseGeschaeftDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.StrasseGeschaeftDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.StrasseGeschaeftDataGridViewTextBoxColumn.DataPropertyName = "StrasseGeschaeft"
+        resources.ApplyResources(Me.StrasseGeschaeftDataGridViewTextBoxColumn, "StrasseGeschaeftDataGridViewTextBoxColumn")
+        Me.StrasseGeschaeftDataGridViewTextBoxColumn.Name = "StrasseGeschaeftDataGridViewTextBoxColumn"
         Me.StrasseGeschaeftDataGridViewTextBoxColumn.ReadOnly = True
         '
         'StrasseGeschaeft2DataGridViewTextBoxColumn
         '
-        Me.StrasseGeschaeft2DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.StrasseGeschaeft2DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.StrasseGeschaeft2DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.StrasseGeschaeft2DataGridViewTextBoxColumn.DataPropertyName = "StrasseGeschaeft2"
+        resources.ApplyResources(Me.StrasseGeschaeft2DataGridViewTextBoxColumn, "StrasseGeschaeft2DataGridViewTextBoxColumn")
+        Me.StrasseGeschaeft2DataGridViewTextBoxColumn.Name = "StrasseGeschaeft2DataGridViewTextBoxColumn"
         Me.StrasseGeschaeft2DataGridViewTextBoxColumn.ReadOnly = True
         '
         'RegionGeschaeftDataGridViewTextBoxColumn
         '
-        Me.RegionGeschaeftDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.RegionGeschaeftDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.RegionGeschaeftDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.RegionGeschaeftDataGridViewTextBoxColumn.DataPropertyName = "RegionGeschaeft"
+        resources.ApplyResources(Me.RegionGeschaeftDataGridViewTextBoxColumn, "RegionGeschaeftDataGridViewTextBoxColumn")
+        Me.RegionGeschaeftDataGridViewTextBoxColumn.Name = "RegionGeschaeftDataGridViewTextBoxColumn"
         Me.RegionGeschaeftDataGridViewTextBoxColumn.ReadOnly = True
         '
         'PLZGeschaeftDataGridViewTextBoxColumn
         '
-        Me.PLZGeschaeftDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.PLZGeschaeftDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.PLZGeschaeftDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.PLZGeschaeftDataGridViewTextBoxColumn.DataPropertyName = "PLZGeschaeft"
+        resources.ApplyResources(Me.PLZGeschaeftDataGridViewTextBoxColumn, "PLZGeschaeftDataGridViewTextBoxColumn")
+        Me.PLZGeschaeftDataGridViewTextBoxColumn.Name = "PLZGeschaeftDataGridViewTextBoxColumn"
         Me.PLZGeschaeftDataGridViewTextBoxColumn.ReadOnly = True
         '
         'OrtGeschaeftDataGridViewTextBoxColumn
         '
-        Me.OrtGeschaeftDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.OrtGeschaeftDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.OrtGeschaeftDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.OrtGeschaeftDataGridViewTextBoxColumn.DataPropertyName = "OrtGeschaeft"
+        resources.ApplyResources(Me.OrtGeschaeftDataGridViewTextBoxColumn, "OrtGeschaeftDataGridViewTextBoxColumn")
+        Me.OrtGeschaeftDataGridViewTextBoxColumn.Name = "OrtGeschaeftDataGridViewTextBoxColumn"
         Me.OrtGeschaeftDataGridViewTextBoxColumn.ReadOnly = True
         '
         'LandGeschaeftDataGridViewTextBoxColumn
         '
-        Me.LandGeschaeftDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.LandGeschaeftDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.LandGeschaeftDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.LandGeschaeftDataGridViewTextBoxColumn.DataPropertyName = "LandGeschaeft"
+        resources.ApplyResources(Me.LandGeschaeftDataGridViewTextBoxColumn, "LandGeschaeftDataGridViewTextBoxColumn")
+        Me.LandGeschaeftDataGridViewTextBoxColumn.Name = "LandGeschaeftDataGridViewTextBoxColumn"
         Me.LandGeschaeftDataGridViewTextBoxColumn.ReadOnly = True
         '
         'StrassePrivatDataGridViewTextBoxColumn
         '
-        Me.StrassePrivatDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.StrassePrivatDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.StrassePrivatDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.StrassePrivatDataGridViewTextBoxColumn.DataPropertyName = "StrassePrivat"
+        resources.ApplyResources(Me.StrassePrivatDataGridViewTextBoxColumn, "StrassePrivatDataGridViewTextBoxColumn")
+        Me.StrassePrivatDataGridViewTextBoxColumn.Name = "StrassePrivatDataGridViewTextBoxColumn"
         Me.StrassePrivatDataGridViewTextBoxColumn.ReadOnly = True
         '
         'StrassePrivat2DataGridViewTextBoxColumn
         '
-        Me.StrassePrivat2DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.StrassePrivat2DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.StrassePrivat2DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.StrassePrivat2DataGridViewTextBoxColumn.DataPropertyName = "StrassePrivat2"
+        resources.ApplyResources(Me.StrassePrivat2DataGridViewTextBoxColumn, "StrassePrivat2DataGridViewTextBoxColumn")
+        Me.StrassePrivat2DataGridViewTextBoxColumn.Name = "StrassePrivat2DataGridViewTextBoxColumn"
         Me.StrassePrivat2DataGridViewTextBoxColumn.ReadOnly = True
         '
         'RegionPrivatDataGridViewTextBoxColumn
         '
-        Me.RegionPrivatDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.RegionPrivatDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.RegionPrivatDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.RegionPrivatDataGridViewTextBoxColumn.DataPropertyName = "RegionPrivat"
+        resources.ApplyResources(Me.RegionPrivatDataGridViewTextBoxColumn, "RegionPrivatDataGridViewTextBoxColumn")
+        Me.RegionPrivatDataGridViewTextBoxColumn.Name = "RegionPrivatDataGridViewTextBoxColumn"
         Me.RegionPrivatDataGridViewTextBoxColumn.ReadOnly = True
         '
         'PLZPrivatDataGridViewTextBoxColumn
         '
-        Me.PLZPrivatDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.PLZPrivatDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.PLZPrivatDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.PLZPrivatDataGridViewTextBoxColumn.DataPropertyName = "PLZPrivat"
+        resources.ApplyResources(Me.PLZPrivatDataGridViewTextBoxColumn, "PLZPrivatDataGridViewTextBoxColumn")
+        Me.PLZPrivatDataGridViewTextBoxColumn.Name = "PLZPrivatDataGridViewTextBoxColumn"
         Me.PLZPrivatDataGridViewTextBoxColumn.ReadOnly = True
         '
         'OrtPrivatDataGridViewTextBoxColumn
         '
-        Me.OrtPrivatDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.OrtPrivatDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.OrtPrivatDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.OrtPrivatDataGridViewTextBoxColumn.DataPropertyName = "OrtPrivat"
+        resources.ApplyResources(Me.OrtPrivatDataGridViewTextBoxColumn, "OrtPrivatDataGridViewTextBoxColumn")
+        Me.OrtPrivatDataGridViewTextBoxColumn.Name = "OrtPrivatDataGridViewTextBoxColumn"
         Me.OrtPrivatDataGridViewTextBoxColumn.ReadOnly = True
         '
         'LandPrivatDataGridViewTextBoxColumn
         '
-        Me.LandPrivatDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.LandPrivatDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.LandPrivatDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.LandPrivatDataGridViewTextBoxColumn.DataPropertyName = "LandPrivat"
+        resources.ApplyResources(Me.LandPrivatDataGridViewTextBoxColumn, "LandPrivatDataGridViewTextBoxColumn")
+        Me.LandPrivatDataGridViewTextBoxColumn.Name = "LandPrivatDataGridViewTextBoxColumn"
         Me.LandPrivatDataGridViewTextBoxColumn.ReadOnly = True
         '
         'WeitereStrasseDataGridViewTextBoxColumn
         '
-        Me.WeitereStrasseDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WeitereStrasseDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WeitereStrasseDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WeitereStrasseDataGridViewTextBoxColumn.DataPropertyName = "WeitereStrasse"
+        resources.ApplyResources(Me.WeitereStrasseDataGridViewTextBoxColumn, "WeitereStrasseDataGridViewTextBoxColumn")
+        Me.WeitereStrasseDataGridViewTextBoxColumn.Name = "WeitereStrasseDataGridViewTextBoxColumn"
         Me.WeitereStrasseDataGridViewTextBoxColumn.ReadOnly = True
         '
         'WeitereRegionDataGridViewTextBoxColumn
         '
-        Me.WeitereRegionDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WeitereRegionDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WeitereRegionDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WeitereRegionDataGridViewTextBoxColumn.DataPropertyName = "WeitereRegion"
+        resources.ApplyResources(Me.WeitereRegionDataGridViewTextBoxColumn, "WeitereRegionDataGridViewTextBoxColumn")
+        Me.WeitereRegionDataGridViewTextBoxColumn.Name = "WeitereRegionDataGridViewTextBoxColumn"
         Me.WeitereRegionDataGridViewTextBoxColumn.ReadOnly = True
         '
         'WeiterePLZDataGridViewTextBoxColumn
         '
-        Me.WeiterePLZDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WeiterePLZDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WeiterePLZDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WeiterePLZDataGridViewTextBoxColumn.DataPropertyName = "WeiterePLZ"
+        resources.ApplyResources(Me.WeiterePLZDataGridViewTextBoxColumn, "WeiterePLZDataGridViewTextBoxColumn")
+        Me.WeiterePLZDataGridViewTextBoxColumn.Name = "WeiterePLZDataGridViewTextBoxColumn"
         Me.WeiterePLZDataGridViewTextBoxColumn.ReadOnly = True
         '
         'WeitererOrtDataGridViewTextBoxColumn
         '
-        Me.WeitererOrtDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WeitererOrtDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WeitererOrtDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WeitererOrtDataGridViewTextBoxColumn.DataPropertyName = "WeitererOrt"
+        resources.ApplyResources(Me.WeitererOrtDataGridViewTextBoxColumn, "WeitererOrtDataGridViewTextBoxColumn")
+        Me.WeitererOrtDataGridViewTextBoxColumn.Name = "WeitererOrtDataGridViewTextBoxColumn"
         Me.WeitererOrtDataGridViewTextBoxColumn.ReadOnly = True
         '
         'WeiteresLandDataGridViewTextBoxColumn
         '
-        Me.WeiteresLandDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WeiteresLandDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WeiteresLandDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WeiteresLandDataGridViewTextBoxColumn.DataPropertyName = "WeiteresLand"
+        resources.ApplyResources(Me.WeiteresLandDataGridViewTextBoxColumn, "WeiteresLandDataGridViewTextBoxColumn")
+        Me.WeiteresLandDataGridViewTextBoxColumn.Name = "WeiteresLandDataGridViewTextBoxColumn"
         Me.WeiteresLandDataGridViewTextBoxColumn.ReadOnly = True
         '
         'AbteilungDataGridViewTextBoxColumn
         '
-        Me.AbteilungDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.AbteilungDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.AbteilungDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.AbteilungDataGridViewTextBoxColumn.DataPropertyName = "Abteilung"
+        resources.ApplyResources(Me.AbteilungDataGridViewTextBoxColumn, "AbteilungDataGridViewTextBoxColumn")
+        Me.AbteilungDataGridViewTextBoxColumn.Name = "AbteilungDataGridViewTextBoxColumn"
         Me.AbteilungDataGridViewTextBoxColumn.ReadOnly = True
         '
         'PositionDataGridViewTextBoxColumn
         '
-        Me.PositionDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.PositionDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.PositionDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.PositionDataGridViewTextBoxColumn.DataPropertyName = "Position"
+        resources.ApplyResources(Me.PositionDataGridViewTextBoxColumn, "PositionDataGridViewTextBoxColumn")
+        Me.PositionDataGridViewTextBoxColumn.Name = "PositionDataGridViewTextBoxColumn"
         Me.PositionDataGridViewTextBoxColumn.ReadOnly = True
         '
         'VorgesetzterDataGridViewTextBoxColumn
         '
-        Me.VorgesetzterDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.VorgesetzterDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.VorgesetzterDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.VorgesetzterDataGridViewTextBoxColumn.DataPropertyName = "Vorgesetzter"
+        resources.ApplyResources(Me.VorgesetzterDataGridViewTextBoxColumn, "VorgesetzterDataGridViewTextBoxColumn")
+        Me.VorgesetzterDataGridViewTextBoxColumn.Name = "VorgesetzterDataGridViewTextBoxColumn"
         Me.VorgesetzterDataGridViewTextBoxColumn.ReadOnly = True
         '
         'TelefonPrivatDataGridViewTextBoxColumn
         '
-        Me.TelefonPrivatDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.TelefonPrivatDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.TelefonPrivatDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.TelefonPrivatDataGridViewTextBoxColumn.DataPropertyName = "TelefonPrivat"
+        resources.ApplyResources(Me.TelefonPrivatDataGridViewTextBoxColumn, "TelefonPrivatDataGridViewTextBoxColumn")
+        Me.TelefonPrivatDataGridViewTextBoxColumn.Name = "TelefonPrivatDataGridViewTextBoxColumn"
         Me.TelefonPrivatDataGridViewTextBoxColumn.ReadOnly = True
         '
         'TelefonPrivat2DataGridViewTextBoxColumn
         '
-        Me.TelefonPrivat2DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.TelefonPrivat2DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.TelefonPrivat2DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.TelefonPrivat2DataGridViewTextBoxColumn.DataPropertyName = "TelefonPrivat2"
+        resources.ApplyResources(Me.TelefonPrivat2DataGridViewTextBoxColumn, "TelefonPrivat2DataGridViewTextBoxColumn")
+        Me.TelefonPrivat2DataGridViewTextBoxColumn.Name = "TelefonPrivat2DataGridViewTextBoxColumn"
         Me.TelefonPrivat2DataGridViewTextBoxColumn.ReadOnly = True
         '
         'FaxPrivatDataGridViewTextBoxColumn
         '
-        Me.FaxPrivatDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.FaxPrivatDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.FaxPrivatDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.FaxPrivatDataGridViewTextBoxColumn.DataPropertyName = "FaxPrivat"
+        resources.ApplyResources(Me.FaxPrivatDataGridViewTextBoxColumn, "FaxPrivatDataGridViewTextBoxColumn")
+        Me.FaxPrivatDataGridViewTextBoxColumn.Name = "FaxPrivatDataGridViewTextBoxColumn"
         Me.FaxPrivatDataGridViewTextBoxColumn.ReadOnly = True
         '
         'TelefonGeschaeftDataGridViewTextBoxColumn
         '
-        Me.TelefonGeschaeftDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.TelefonGeschaeftDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.TelefonGeschaeftDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.TelefonGeschaeftDataGridViewTextBoxColumn.DataPropertyName = "TelefonGeschaeft"
+        resources.ApplyResources(Me.TelefonGeschaeftDataGridViewTextBoxColumn, "TelefonGeschaeftDataGridViewTextBoxColumn")
+        Me.TelefonGeschaeftDataGridViewTextBoxColumn.Name = "TelefonGeschaeftDataGridViewTextBoxColumn"
         Me.TelefonGeschaeftDataGridViewTextBoxColumn.ReadOnly = True
         '
         'TelefonGeschaeft2DataGridViewTextBoxColumn
         '
-        Me.TelefonGeschaeft2DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.TelefonGeschaeft2DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.TelefonGeschaeft2DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.TelefonGeschaeft2DataGridViewTextBoxColumn.DataPropertyName = "TelefonGeschaeft2"
+        resources.ApplyResources(Me.TelefonGeschaeft2DataGridViewTextBoxColumn, "TelefonGeschaeft2DataGridViewTextBoxColumn")
+        Me.TelefonGeschaeft2DataGridViewTextBoxColumn.Name = "TelefonGeschaeft2DataGridViewTextBoxColumn"
         Me.TelefonGeschaeft2DataGridViewTextBoxColumn.ReadOnly = True
         '
         'TelefonZentraleGeschaeftDataGridViewTextBoxColumn
         '
-        Me.TelefonZentraleGeschaeftDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.TelefonZentraleGeschaeftDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.TelefonZentraleGeschaeftDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.TelefonZentraleGeschaeftDataGridViewTextBoxColumn.DataPropertyName = "TelefonZentraleGeschaeft"
+        resources.ApplyResources(Me.TelefonZentraleGeschaeftDataGridViewTextBoxColumn, "TelefonZentraleGeschaeftDataGridViewTextBoxColumn")
+        Me.TelefonZentraleGeschaeftDataGridViewTextBoxColumn.Name = "TelefonZentraleGeschaeftDataGridViewTextBoxColumn"
         Me.TelefonZentraleGeschaeftDataGridViewTextBoxColumn.ReadOnly = True
         '
         'FaxGeschaeftDataGridViewTextBoxColumn
         '
-        Me.FaxGeschaeftDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.FaxGeschaeftDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.FaxGeschaeftDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.FaxGeschaeftDataGridViewTextBoxColumn.DataPropertyName = "FaxGeschaeft"
+        resources.ApplyResources(Me.FaxGeschaeftDataGridViewTextBoxColumn, "FaxGeschaeftDataGridViewTextBoxColumn")
+        Me.FaxGeschaeftDataGridViewTextBoxColumn.Name = "FaxGeschaeftDataGridViewTextBoxColumn"
         Me.FaxGeschaeftDataGridViewTextBoxColumn.ReadOnly = True
         '
         'TelefonAssistentDataGridViewTextBoxColumn
         '
-        Me.TelefonAssistentDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.TelefonAssistentDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.TelefonAssistentDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.TelefonAssistentDataGridViewTextBoxColumn.DataPropertyName = "TelefonAssistent"
+        resources.ApplyResources(Me.TelefonAssistentDataGridViewTextBoxColumn, "TelefonAssistentDataGridViewTextBoxColumn")
+        Me.TelefonAssistentDataGridViewTextBoxColumn.Name = "TelefonAssistentDataGridViewTextBoxColumn"
         Me.TelefonAssistentDataGridViewTextBoxColumn.ReadOnly = True
         '
         'WeiteresFaxDataGridViewTextBoxColumn
         '
-        Me.WeiteresFaxDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WeiteresFaxDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WeiteresFaxDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WeiteresFaxDataGridViewTextBoxColumn.DataPropertyName = "WeiteresFax"
+        resources.ApplyResources(Me.WeiteresFaxDataGridViewTextBoxColumn, "WeiteresFaxDataGridViewTextBoxColumn")
+        Me.WeiteresFaxDataGridViewTextBoxColumn.Name = "WeiteresFaxDataGridViewTextBoxColumn"
         Me.WeiteresFaxDataGridViewTextBoxColumn.ReadOnly = True
         '
         'WeiteresTelefonDataGridViewTextBoxColumn
         '
-        Me.WeiteresTelefonDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WeiteresTelefonDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WeiteresTelefonDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WeiteresTelefonDataGridViewTextBoxColumn.DataPropertyName = "WeiteresTelefon"
+        resources.ApplyResources(Me.WeiteresTelefonDataGridViewTextBoxColumn, "WeiteresTelefonDataGridViewTextBoxColumn")
+        Me.WeiteresTelefonDataGridViewTextBoxColumn.Name = "WeiteresTelefonDataGridViewTextBoxColumn"
         Me.WeiteresTelefonDataGridViewTextBoxColumn.ReadOnly = True
         '
         'MobiltelefonDataGridViewTextBoxColumn
         '
-        Me.MobiltelefonDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.MobiltelefonDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.MobiltelefonDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.MobiltelefonDataGridViewTextBoxColumn.DataPropertyName = "Mobiltelefon"
+        resources.ApplyResources(Me.MobiltelefonDataGridViewTextBoxColumn, "MobiltelefonDataGridViewTextBoxColumn")
+        Me.MobiltelefonDataGridViewTextBoxColumn.Name = "MobiltelefonDataGridViewTextBoxColumn"
         Me.MobiltelefonDataGridViewTextBoxColumn.ReadOnly = True
         '
         'Mobiltelefon2DataGridViewTextBoxColumn
         '
-        Me.Mobiltelefon2DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.Mobiltelefon2DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.Mobiltelefon2DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.Mobiltelefon2DataGridViewTextBoxColumn.DataPropertyName = "Mobiltelefon2"
+        resources.ApplyResources(Me.Mobiltelefon2DataGridViewTextBoxColumn, "Mobiltelefon2DataGridViewTextBoxColumn")
+        Me.Mobiltelefon2DataGridViewTextBoxColumn.Name = "Mobiltelefon2DataGridViewTextBoxColumn"
         Me.Mobiltelefon2DataGridViewTextBoxColumn.ReadOnly = True
         '
         'PagerDataGridViewTextBoxColumn
         '
-        Me.PagerDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.PagerDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.PagerDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.PagerDataGridViewTextBoxColumn.DataPropertyName = "Pager"
+        resources.ApplyResources(Me.PagerDataGridViewTextBoxColumn, "PagerDataGridViewTextBoxColumn")
+        Me.PagerDataGridViewTextBoxColumn.Name = "PagerDataGridViewTextBoxColumn"
         Me.PagerDataGridViewTextBoxColumn.ReadOnly = True
         '
         'AutotelefonDataGridViewTextBoxColumn
         '
-        Me.AutotelefonDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.AutotelefonDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.AutotelefonDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.AutotelefonDataGridViewTextBoxColumn.DataPropertyName = "Autotelefon"
+        resources.ApplyResources(Me.AutotelefonDataGridViewTextBoxColumn, "AutotelefonDataGridViewTextBoxColumn")
+        Me.AutotelefonDataGridViewTextBoxColumn.Name = "AutotelefonDataGridViewTextBoxColumn"
         Me.AutotelefonDataGridViewTextBoxColumn.ReadOnly = True
         '
         'Benutzer1DataGridViewTextBoxColumn
         '
-        Me.Benutzer1DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.Benutzer1DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.Benutzer1DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.Benutzer1DataGridViewTextBoxColumn.DataPropertyName = "Benutzer1"
+        resources.ApplyResources(Me.Benutzer1DataGridViewTextBoxColumn, "Benutzer1DataGridViewTextBoxColumn")
+        Me.Benutzer1DataGridViewTextBoxColumn.Name = "Benutzer1DataGridViewTextBoxColumn"
         Me.Benutzer1DataGridViewTextBoxColumn.ReadOnly = True
         '
         'Benutzer2DataGridViewTextBoxColumn
         '
-        Me.Benutzer2DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.Benutzer2DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.Benutzer2DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.Benutzer2DataGridViewTextBoxColumn.DataPropertyName = "Benutzer2"
+        resources.ApplyResources(Me.Benutzer2DataGridViewTextBoxColumn, "Benutzer2DataGridViewTextBoxColumn")
+        Me.Benutzer2DataGridViewTextBoxColumn.Name = "Benutzer2DataGridViewTextBoxColumn"
         Me.Benutzer2DataGridViewTextBoxColumn.ReadOnly = True
         '
         'Benutzer3DataGridViewTextBoxColumn
         '
-        Me.Benutzer3DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.Benutzer3DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.Benutzer3DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.Benutzer3DataGridViewTextBoxColumn.DataPropertyName = "Benutzer3"
+        resources.ApplyResources(Me.Benutzer3DataGridViewTextBoxColumn, "Benutzer3DataGridViewTextBoxColumn")
+        Me.Benutzer3DataGridViewTextBoxColumn.Name = "Benutzer3DataGridViewTextBoxColumn"
         Me.Benutzer3DataGridViewTextBoxColumn.ReadOnly = True
         '
         'Benutzer4DataGridViewTextBoxColumn
         '
-        Me.Benutzer4DataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.Benutzer4DataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.Benutzer4DataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.Benutzer4DataGridViewTextBoxColumn.DataPropertyName = "Benutzer4"
+        resources.ApplyResources(Me.Benutzer4DataGridViewTextBoxColumn, "Benutzer4DataGridViewTextBoxColumn")
+        Me.Benutzer4DataGridViewTextBoxColumn.Name = "Benutzer4DataGridViewTextBoxColumn"
         Me.Benutzer4DataGridViewTextBoxColumn.ReadOnly = True
         '
         'BerufDataGridViewTextBoxColumn
         '
-        Me.BerufDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.BerufDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.BerufDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.BerufDataGridViewTextBoxColumn.DataPropertyName = "Beruf"
+        resources.ApplyResources(Me.BerufDataGridViewTextBoxColumn, "BerufDataGridViewTextBoxColumn")
+        Me.BerufDataGridViewTextBoxColumn.Name = "BerufDataGridViewTextBoxColumn"
         Me.BerufDataGridViewTextBoxColumn.ReadOnly = True
         '
         'EmailAdresseDataGridViewTextBoxColumn
         '
-        Me.EmailAdresseDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.EmailAdresseDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.EmailAdresseDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.EmailAdresseDataGridViewTextBoxColumn.DataPropertyName = "EmailAdresse"
+        resources.ApplyResources(Me.EmailAdresseDataGridViewTextBoxColumn, "EmailAdresseDataGridViewTextBoxColumn")
+        Me.EmailAdresseDataGridViewTextBoxColumn.Name = "EmailAdresseDataGridViewTextBoxColumn"
         Me.EmailAdresseDataGridViewTextBoxColumn.ReadOnly = True
         '
         'Email2AdresseDataGridViewTextBoxColumn
         '
-        Me.Email2AdresseDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.Email2AdresseDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.Email2AdresseDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.Email2AdresseDataGridViewTextBoxColumn.DataPropertyName = "Email2Adresse"
+        resources.ApplyResources(Me.Email2AdresseDataGridViewTextBoxColumn, "Email2AdresseDataGridViewTextBoxColumn")
+        Me.Email2AdresseDataGridViewTextBoxColumn.Name = "Email2AdresseDataGridViewTextBoxColumn"
         Me.Email2AdresseDataGridViewTextBoxColumn.ReadOnly = True
         '
         'Email3AdresseDataGridViewTextBoxColumn
         '
-        Me.Email3AdresseDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.Email3AdresseDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.Email3AdresseDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.Email3AdresseDataGridViewTextBoxColumn.DataPropertyName = "Email3Adresse"
+        resources.ApplyResources(Me.Email3AdresseDataGridViewTextBoxColumn, "Email3AdresseDataGridViewTextBoxColumn")
+        Me.Email3AdresseDataGridViewTextBoxColumn.Name = "Email3AdresseDataGridViewTextBoxColumn"
         Me.Email3AdresseDataGridViewTextBoxColumn.ReadOnly = True
         '
         'InitialenDataGridViewTextBoxColumn
         '
-        Me.InitialenDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.InitialenDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.InitialenDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.InitialenDataGridViewTextBoxColumn.DataPropertyName = "Initialen"
+        resources.ApplyResources(Me.InitialenDataGridViewTextBoxColumn, "InitialenDataGridViewTextBoxColumn")
+        Me.InitialenDataGridViewTextBoxColumn.Name = "InitialenDataGridViewTextBoxColumn"
         Me.InitialenDataGridViewTextBoxColumn.ReadOnly = True
         '
         'GeburtstagDataGridViewTextBoxColumn
         '
-        Me.GeburtstagDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.GeburtstagDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.GeburtstagDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.GeburtstagDataGridViewTextBoxColumn.DataPropertyName = "Geburtstag"
+        resources.ApplyResources(Me.GeburtstagDataGridViewTextBoxColumn, "GeburtstagDataGridViewTextBoxColumn")
+        Me.GeburtstagDataGridViewTextBoxColumn.Name = "GeburtstagDataGridViewTextBoxColumn"
         Me.GeburtstagDataGridViewTextBoxColumn.ReadOnly = True
         '
         'GeschlechtDataGridViewTextBoxColumn
         '
-        Me.GeschlechtDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.GeschlechtDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.GeschlechtDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.GeschlechtDataGridViewTextBoxColumn.DataPropertyName = "Geschlecht"
+        resources.ApplyResources(Me.GeschlechtDataGridViewTextBoxColumn, "GeschlechtDataGridViewTextBoxColumn")
+        Me.GeschlechtDataGridViewTextBoxColumn.Name = "GeschlechtDataGridViewTextBoxColumn"
         Me.GeschlechtDataGridViewTextBoxColumn.ReadOnly = True
         '
         'JahrestagDataGridViewTextBoxColumn
         '
-        Me.JahrestagDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.JahrestagDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.JahrestagDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.JahrestagDataGridViewTextBoxColumn.DataPropertyName = "Jahrestag"
+        resources.ApplyResources(Me.JahrestagDataGridViewTextBoxColumn, "JahrestagDataGridViewTextBoxColumn")
+        Me.JahrestagDataGridViewTextBoxColumn.Name = "JahrestagDataGridViewTextBoxColumn"
         Me.JahrestagDataGridViewTextBoxColumn.ReadOnly = True
         '
         'HobbyDataGridViewTextBoxColumn
         '
-        Me.HobbyDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.HobbyDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.HobbyDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.HobbyDataGridViewTextBoxColumn.DataPropertyName = "Hobby"
+        resources.ApplyResources(Me.HobbyDataGridViewTextBoxColumn, "HobbyDataGridViewTextBoxColumn")
+        Me.HobbyDataGridViewTextBoxColumn.Name = "HobbyDataGridViewTextBoxColumn"
         Me.HobbyDataGridViewTextBoxColumn.ReadOnly = True
         '
         'KinderDataGridViewTextBoxColumn
         '
-        Me.KinderDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.KinderDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.KinderDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.KinderDataGridViewTextBoxColumn.DataPropertyName = "Kinder"
+        resources.ApplyResources(Me.KinderDataGridViewTextBoxColumn, "KinderDataGridViewTextBoxColumn")
+        Me.KinderDataGridViewTextBoxColumn.Name = "KinderDataGridViewTextBoxColumn"
         Me.KinderDataGridViewTextBoxColumn.ReadOnly = True
         '
         'PostfachPLZGeschaeftDataGridViewTextBoxColumn
         '
-        Me.PostfachPLZGeschaeftDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.PostfachPLZGeschaeftDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.PostfachPLZGeschaeftDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.PostfachPLZGeschaeftDataGridViewTextBoxColumn.DataPropertyName = "PostfachPLZGeschaeft"
+        resources.ApplyResources(Me.PostfachPLZGeschaeftDataGridViewTextBoxColumn, "PostfachPLZGeschaeftDataGridViewTextBoxColumn")
+        Me.PostfachPLZGeschaeftDataGridViewTextBoxColumn.Name = "PostfachPLZGeschaeftDataGridViewTextBoxColumn"
         Me.PostfachPLZGeschaeftDataGridViewTextBoxColumn.ReadOnly = True
         '
         'PostfachGeschaeftDataGridViewTextBoxColumn
         '
-        Me.PostfachGeschaeftDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.PostfachGeschaeftDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.PostfachGeschaeftDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.PostfachGeschaeftDataGridViewTextBoxColumn.DataPropertyName = "PostfachGeschaeft"
+        resources.ApplyResources(Me.PostfachGeschaeftDataGridViewTextBoxColumn, "PostfachGeschaeftDataGridViewTextBoxColumn")
+        Me.PostfachGeschaeftDataGridViewTextBoxColumn.Name = "PostfachGeschaeftDataGridViewTextBoxColumn"
         Me.PostfachGeschaeftDataGridViewTextBoxColumn.ReadOnly = True
         '
         'PostfachPLZPrivatDataGridViewTextBoxColumn
         '
-        Me.PostfachPLZPrivatDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.PostfachPLZPrivatDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.PostfachPLZPrivatDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.PostfachPLZPrivatDataGridViewTextBoxColumn.DataPropertyName = "PostfachPLZPrivat"
+        resources.ApplyResources(Me.PostfachPLZPrivatDataGridViewTextBoxColumn, "PostfachPLZPrivatDataGridViewTextBoxColumn")
+        Me.PostfachPLZPrivatDataGridViewTextBoxColumn.Name = "PostfachPLZPrivatDataGridViewTextBoxColumn"
         Me.PostfachPLZPrivatDataGridViewTextBoxColumn.ReadOnly = True
         '
         'PostfachPrivatDataGridViewTextBoxColumn
         '
-        Me.PostfachPrivatDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.PostfachPrivatDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.PostfachPrivatDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.PostfachPrivatDataGridViewTextBoxColumn.DataPropertyName = "PostfachPrivat"
+        resources.ApplyResources(Me.PostfachPrivatDataGridViewTextBoxColumn, "PostfachPrivatDataGridViewTextBoxColumn")
+        Me.PostfachPrivatDataGridViewTextBoxColumn.Name = "PostfachPrivatDataGridViewTextBoxColumn"
         Me.PostfachPrivatDataGridViewTextBoxColumn.ReadOnly = True
         '
         'PrioritaetDataGridViewTextBoxColumn
         '
-        Me.PrioritaetDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.PrioritaetDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.PrioritaetDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.PrioritaetDataGridViewTextBoxColumn.DataPropertyName = "Prioritaet"
+        resources.ApplyResources(Me.PrioritaetDataGridViewTextBoxColumn, "PrioritaetDataGridViewTextBoxColumn")
+        Me.PrioritaetDataGridViewTextBoxColumn.Name = "PrioritaetDataGridViewTextBoxColumn"
         Me.PrioritaetDataGridViewTextBoxColumn.ReadOnly = True
         '
         'SpracheDataGridViewTextBoxColumn
         '
-        Me.SpracheDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.SpracheDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.SpracheDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.SpracheDataGridViewTextBoxColumn.DataPropertyName = "Sprache"
+        resources.ApplyResources(Me.SpracheDataGridViewTextBoxColumn, "SpracheDataGridViewTextBoxColumn")
+        Me.SpracheDataGridViewTextBoxColumn.Name = "SpracheDataGridViewTextBoxColumn"
         Me.SpracheDataGridViewTextBoxColumn.ReadOnly = True
         '
         'WebseiteDataGridViewTextBoxColumn
         '
-        Me.WebseiteDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.WebseiteDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.WebseiteDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.WebseiteDataGridViewTextBoxColumn.DataPropertyName = "Webseite"
+        resources.ApplyResources(Me.WebseiteDataGridViewTextBoxColumn, "WebseiteDataGridViewTextBoxColumn")
+        Me.WebseiteDataGridViewTextBoxColumn.Name = "WebseiteDataGridViewTextBoxColumn"
         Me.WebseiteDataGridViewTextBoxColumn.ReadOnly = True
         '
         'VertraulichkeitDataGridViewTextBoxColumn
         '
-        Me.VertraulichkeitDataGridViewTextBoxColumn.DataPropertyName = Global.Microsoft.VisualBasic.ChrW(0)
-        resources.ApplyResources(Me.VertraulichkeitDataGridViewTextBoxColumn, Global.Microsoft.VisualBasic.ChrW(0))
-        Me.VertraulichkeitDataGridViewTextBoxColumn.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.VertraulichkeitDataGridViewTextBoxColumn.DataPropertyName = "Vertraulichkeit"
+        resources.ApplyResources(Me.VertraulichkeitDataGridViewTextBoxColumn, "VertraulichkeitDataGridViewTextBoxColumn")
+        Me.VertraulichkeitDataGridViewTextBoxColumn.Name = "VertraulichkeitDataGridViewTextBoxColumn"
         Me.VertraulichkeitDataGridViewTextBoxColumn.ReadOnly = True
         '
         'TbSuccAdrBindingSource
         '
-        Me.TbSuccAdrBindingSource.DataMember = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.TbSuccAdrBindingSource.DataMember = "tbSuccAdr"
         Me.TbSuccAdrBindingSource.DataSource = Me.adraxUsrDataSet
         '
         'adraxUsrDataSet
         '
-        Me.adraxUsrDataSet.DataSetName = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.adraxUsrDataSet.DataSetName = "adraxusrDataSet"
         Me.adraxUsrDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'TbSuccAdrTableAdapter
@@ -770,7 +770,7 @@ Partial Class fmImport
         '
         'fmImport
         '
-        resources.ApplyResources(Me, Global.Microsoft.VisualBasic.ChrW(0))
+        resources.ApplyResources(Me, "$this")
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.bnPreview)
         Me.Controls.Add(Me.bnOpen)
@@ -787,7 +787,7 @@ Partial Class fmImport
         Me.Controls.Add(Me.bnCancel)
         Me.Controls.Add(Me.bnImportData)
         Me.Controls.Add(Me.txImportPath)
-        Me.Name = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.Name = "fmImport"
         CType(Me.dgvTbSuccAdr, System.ComponentModel.ISupportInitialize).EndInit()
         Me.rbGroupSource.ResumeLayout(False)
         Me.rbGroupSource.PerformLayout()
