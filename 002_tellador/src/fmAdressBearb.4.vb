@@ -250,7 +250,7 @@ Partial Public Class fmAdressBearb
                                 strBuilder.Append(dColumn.ColumnName & " Like " & "'%" & filtextString.Trim.Replace("%", "") _
                                                     .Replace("*", "").Replace("'", "''") & "%'")
                                 i += 1
-                            Case Else
+                            Case "Int32"
                                 If IsNumeric(filtextString) Then
                                     If i > 0 Then
                                         strBuilder.Append(" OR ")
