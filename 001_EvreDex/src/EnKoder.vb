@@ -88,7 +88,7 @@ Public Class EnKoder
         Dim tmpString As String = ""
         tmpString = ""
         If Key.Length > 30 Then
-            Key = Key.Substring(0, 40)
+            Key = Key.Substring(0, 30)
         End If
         For ShortCounter = 0 To 4
             i = ShortCounter * 5

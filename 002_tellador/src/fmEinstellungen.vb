@@ -84,7 +84,7 @@ Public Class fmEinstellungen
             filename = My.Settings.adraxUsrDBDir
             .Multiselect = False
             .Title = String.Format(My.Resources.strMsgDBTargetFolder, My.Settings.adraxUsrDBName)
-            .Filter = ""
+            .Filter = "Datenbank (*.mdb)|*.mdb"
             .FileName = filename & "\" & My.Settings.adraxUsrDBName
 
             strMaxSearchSchnappAuslaenge = filename.ToString().Length
@@ -99,14 +99,14 @@ Public Class fmEinstellungen
             Dim fbRet As DialogResult = .ShowDialog()
             Select Case fbRet
                 Case Windows.Forms.DialogResult.OK
-                    Dim mdbPosition As Integer = (1 + .FileName.LastIndexOf("\"))
+                    Dim mdbPosition As Integer = (1 + .FileName.LastIndexOf(Path.DirectorySeparatorChar))
                     DbName = .FileName.Substring(mdbPosition, (Len(.FileName) - mdbPosition))
 
                     If Not (DbName.ToLower() Like "*.mdb".ToLower()) Then
                         MsgBox("Ungültiger Dateiname.", MsgBoxStyle.Exclamation)
                         Exit Sub
                     End If
-                    filename = .FileName.Substring(0, (.FileName.LastIndexOf("\")))
+                    filename = .FileName.Substring(0, (.FileName.LastIndexOf(Path.DirectorySeparatorChar)))
 
                     If filename.ToLower = My.Settings.adraxUsrDBDir.ToLower And DbName.ToLower = My.Settings.adraxUsrDBName.ToLower Then
                         Exit Sub
@@ -175,7 +175,7 @@ Public Class fmEinstellungen
             Select Case txDBPath.Text.ToString = oldDataDirectory.ToString
                 Case False
                     My.Settings.adraxUsrDBDir = txDBPath.Text
-                    My.Settings("adraxUsrConnectionString") = My.Settings.adraxUsrConnectionString.Replace("", txDBPath.Text)
+                    My.Settings("adraxUsrConnectionString") = My.Settings.adraxUsrConnectionString.Replace(oldDataDirectory, txDBPath.Text)
                     My.Settings.adraxUsrDBDir = txDBPath.Text
                     display_info()
 
@@ -201,7 +201,7 @@ Public Class fmEinstellungen
         Dim Resulttext As String
         Dim ErrorMesssage As String
         Dim mdbpath = My.Settings.adraxUsrDBDir & "\" & My.Settings.adraxUsrDBName
-        Dim TempPath = My.Settings.adraxUsrDBDir & "\" & My.Settings.adraxUsrDBName
+        Dim TempPath = My.Settings.adraxUsrDBDir & "\~" & My.Settings.adraxUsrDBName
 
         Dim Result As Boolean = fctCompactDatabase(My.Settings.adraxUsrConnectionString, mdbpath, TempPath)
 
@@ -211,6 +211,7 @@ Public Class fmEinstellungen
                 Resulttext = String.Format(ErrorMesssage, mdbpath)
                 MsgBox(Resulttext)
             Case Else
+                MsgBox(String.Format(My.Resources.strMsgDBCompactSuccess, mdbpath))
         End Select
     End Sub
 
@@ -230,17 +231,19 @@ Public Class fmEinstellungen
             Dim foundSpecialCharacters As Boolean
             Dim optionIgnoreCase As RegexOptions = System.Text.RegularExpressions.RegexOptions.IgnoreCase
 
-            regexSpecialCharacters = New System.Text.RegularExpressions.Regex("[|\|\/]", optionIgnoreCase)
+            regexSpecialCharacters = New System.Text.RegularExpressions.Regex("[|\\/]", optionIgnoreCase)
             foundSpecialCharacters = False
 
             Select Case txDbIndividual.TextLength
                 Case Is > 0
-                    If (regexSpecialCharacters.IsMatch(txDbIndividual.Text) = False) Then
+                    If (regexSpecialCharacters.IsMatch(txDbIndividual.Text) = True) Then
                         MessageBox.Show(String.Format(My.Resources.strMsgIndiv, vbTab), My.Resources.strMsgIndivTitle)
                         e.Cancel = True
                         TrennePrasierbereich()
                         Exit Sub
                     End If
+                Case Else
+                    Exit Sub
             End Select
 
             objNewDb = New FileInfo(objMasterDB.DirectoryName.ToString & "\" & txDbIndividual.Text & ".mdb")
@@ -309,7 +312,7 @@ Public Class fmEinstellungen
     Private Sub ForceFocusChange_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txDbIndividual.KeyDown
         Select Case e.KeyCode
             Case 9, 13
-                GroupBox1.Focus()
+                GroupBox1.SelectNextControl(txDbIndividual, True, True, True, True)
             Case 10
             Case 11
             Case Keys.Clear

@@ -1,6 +1,12 @@
 Option Explicit On
 
 Public Class fmInfo
+    Sub New()
+        InitializeComponent()
+        txVersion.Text = My.Application.Info.Version.ToString(2)
+        txBuild.Text = My.Application.Info.Version.ToString
+    End Sub
+
     Private Sub fmInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub

@@ -68,6 +68,7 @@ Partial Class fmLizenz
         '
         'bnCancel
         '
+        Me.bnCancel.CausesValidation = False
         Me.bnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
         resources.ApplyResources(Me.bnCancel, "bnCancel")
         Me.bnCancel.Name = "bnCancel"

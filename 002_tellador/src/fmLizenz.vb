@@ -52,6 +52,7 @@ Public Class fmLizenz
                                  Handles bnRegister.Click
         Dim l As New Stopwatch, _
         controlLengthEMailMsg As Integer = 5
+        tbUsrLic_Validated(sender, e)
 
         If tbUsrDat.Text.Length < controlLengthEMailMsg Then
             Beep()
@@ -62,9 +63,9 @@ Public Class fmLizenz
             lbStatus.Text = ""
         End If
         If fcCheckLicense(tbUsrDat.Text, Me.pUsrLic) Then
-            My.Computer.Registry.LocalMachine.OpenSubKey(strSubRegAddrHKLM, True) _
+            My.Computer.Registry.LocalMachine.CreateSubKey(strSubRegAddrHKLM) _
                 .SetValue(strKeyRegUsrDat, tbUsrDat.Text, Microsoft.Win32.RegistryValueKind.String)
-            My.Computer.Registry.LocalMachine.OpenSubKey(strSubRegAddrHKLM, True) _
+            My.Computer.Registry.LocalMachine.CreateSubKey(strSubRegAddrHKLM) _
                 .SetValue(strKeyRegUsrLic, Me.pUsrLic, Microsoft.Win32.RegistryValueKind.String)
             MsgBox(My.Resources.strMsgLicenseOK)
             fmMenu.lbStatus.Text = ""
@@ -111,7 +112,7 @@ Public Class fmLizenz
             tbUsrDat.Text = t.Trim(CChar(" "))
             Dim myReg As System.Text.RegularExpressions.Regex = New Regex(strRegEx)
             If Not myReg.Match(tbUsrDat.Text).Success Then
-                Dim result = MsgBox("")
+                Dim result = MsgBox("Bitte geben Sie eine gültige E-Mail-Adresse ein.")
                 tbUsrDat.Undo()
                 e.Cancel = True
             End If
