@@ -4,7 +4,6 @@ Imports tellador.EvreDex
 Imports tellador.FileService
 Imports tellador.PathService
 Imports System.Drawing.Printing
-Imports System.Printing
 
 Partial Public Class fmDrucken
     Inherits System.Windows.Forms.Form
@@ -25,7 +24,7 @@ Partial Public Class fmDrucken
 
         If ReCreateTbRegisterBuchstabe() = False Then
 
-            MsgBox(My.Resources.Space)
+            MsgBox(EvreDex.ReadXMLStringtable.Messagetext("DruckRegisterFehler"))
             Me.Close()
 
             Exit Sub
@@ -53,7 +52,7 @@ Partial Public Class fmDrucken
 
         nHerstellerNr = CByte(My.Settings.HerstellerNr)
 
-        Dim strFilter As String = My.Resources.Space & nHerstellerNr.ToString
+        Dim strFilter As String = "HerstellerNr = " & nHerstellerNr.ToString
 
         Me.tbHerstellerBindingSource.Filter = strFilter
 
@@ -228,7 +227,7 @@ Partial Public Class fmDrucken
             fFontBody = Me.FontDialog1.Font
         End If
 
-        If fColorBody.Name <> My.Resources.Space Then
+        If Not fColorBody.IsEmpty Then
 
             Me.FontDialog1.Color = fColorBody
         Else
@@ -238,13 +237,13 @@ Partial Public Class fmDrucken
 
         Me.tbFont.Font = fFontBody
         Me.tbFont.ForeColor = fColorBody
-        Me.tbFont.Text = fFontBody.Name & My.Resources.Comma & fFontBody.Size
+        Me.tbFont.Text = fFontBody.Name & " " & fFontBody.Size
 
         Me.rbRangeFull.Checked = True
         Me.liTabFrom.Enabled = False
         Me.liTabTo.Enabled = False
 
-        Me.lbStatus.Text = My.Resources.Space
+        Me.lbStatus.Text = ""
 
         bFormLoad = False
 

@@ -171,7 +171,7 @@ Partial Public Class fmDrucken
         End If
 
 
-        If Not GetDataFromOrganizers() Then
+        If Not gr() Then
             MsgBox(My.Resources.strMsgNoMatchingRecords)
             e.Cancel = True
             Exit Sub

@@ -26,7 +26,7 @@ Partial Public Class fmDrucken
                 i = 1 'Für Fehlerausgabe
                 If PrintAdrIdCheck.Checked = True Then
                     'Ausgabe AdressID für Update Mobile Enumeration an der ersten Stelle
-                    pAusgabeList.Add(SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_Name1)) & Chr(10) & SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_AdressId)) & Chr(System.IO.Ports.Parity.Space))
+                    pAusgabeList.Add(SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_Name1)) & " (" & SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_AdressId)) & ")")
                 Else
                     'Ausgabe Name1 (auch als Dummy)
                     pAusgabeList.Add(SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_Name1)))
@@ -40,7 +40,7 @@ Partial Public Class fmDrucken
                         & SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_Anrede)) & "!" _
                         & SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_Titel)) & "!" _
                         & SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_Vorname)) & "!" _
-                        & SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_Name1)) & "!" _
+                        & SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_Nachname)) & "!" _
                         & SFZeile(SFDict.Item(fmDruckenConst.DatenfeldNamen.pf_Name2))
 
                     FullName = FullName.Replace(Chr(Keys.BrowserStop), "!")
@@ -68,8 +68,6 @@ Partial Public Class fmDrucken
                 AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_GeschaeftsadresseNr))) 'Geschäftadressse-Hausnummer
                 i = 351
                 AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_GeschaeftsadressseZusatz))) 'Geschäftadressse-Adresszusatz
-                i = 36
-                AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_GeschaeftsadresseOrt))) 'Geschäftadressse-Ort
                 i = 37
                 AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_GeschaeftsadresseStrassePLZ)) & "!" & SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_GeschaeftsadresseOrt))) 'Geschäftadressse-PLZ Ort
                 i = 38
@@ -86,8 +84,6 @@ Partial Public Class fmDrucken
                 AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_PrivatadresseNr))) 'Privatadressse-Hausnummer
                 i = 421
                 AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_PrivatadresszusatzZusatz))) 'Privatadressse-Adresszusatz
-                i = 43
-                AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_PrivatadresszusatzOrt))) 'Privatadressse-Ort
                 i = 44
                 AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_PrivatadresszusatzRegion)) & "!" & SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_PrivatadresszusatzOrt))) 'Privatadressse-Bundesland Ort
                 i = 45
@@ -107,7 +103,7 @@ Partial Public Class fmDrucken
                 i = 463
                 AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_GeschaeftsadresseLand4))) 'Geschäftadressse-Land4
                 i = 464
-                AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_GeschaeftsadresseStrassePLZ)) & "!" & SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_GeschaeftsadresseStrasse))) 'Geschäftsadressse-DINBrief
+                AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_WeiterePLZ)) & "!" & SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_WeitererOrt))) 'Geschäftsadressse-DINBrief
                 i = 465
                 AddLine("", SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_GeschaeftsadresseZusatzVoll))) 'Geschäftsadressse-Adresszusatzvoll
 
@@ -190,17 +186,17 @@ Partial Public Class fmDrucken
                 AddLine(DruckTexte.lbVertraulichkeit & Chr(247), SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_Vertraulichkeit))) 'Vertraulichkeit
 
                 If SFZeile(SFDict(fmDruckenConst.DatenfeldNamen.pf_Gruppe)) <> Gruppe Then
-                    If PrintFooter(g) = False Then 'Fussdaten
+                    If Drucken(g) = False Then 'Fussdaten
                         If bPrintFromPageReached And bPrintToPageCompleted Then
                             ' Abbruch, wenn Ende erreicht
                             Return False
                         End If
-                        PrintFooter(g) 'Fussdaten
+                        Drucken(g) 'Fussdaten
                     End If
                 End If
 
                 'Index neu setzen
-                UpdateIndex(ic, bFinished, g)
+                AusgabeStrings(ic, bFinished, g)
 
                 If bFinished = True Then
                     Return False
@@ -216,6 +212,13 @@ Partial Public Class fmDrucken
         End Try
 
 
+    End Function
+
+    'Layout-Durchlauf: alle Druckzeilen in die Flat-Datei schreiben; True, wenn Zeilen geschrieben wurden
+    Private Function OpenFlatFile(ByVal pEA As System.Drawing.Printing.PrintPageEventArgs) As Boolean
+        PrintNextLabel(pEA)
+        swFlatFile.Flush()
+        Return swFlatFile.BaseStream.Length > 0
     End Function
 
 #End Region

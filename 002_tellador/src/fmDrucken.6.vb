@@ -15,7 +15,7 @@ Partial Public Class fmDrucken
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         Dim n, c As Integer 'Hilfsvariablen für die Positionierung und Auswahl des Textes
-        Dim b As Byte
+        Dim b As Single
         Dim Schritt As Short
         Dim FontStyle As FontStyle
 
@@ -44,7 +44,7 @@ Partial Public Class fmDrucken
                 Schritt = 8007
                 If PrintDuplexCheck.Checked Then
                     If rbDuplexAuto.Checked Then
-                        tbPrintCmd.CommandText = PrintCommand
+                        tbPrintCmd.CommandText = PrintCommand & txtSortSeiten
                     ElseIf rbDuplexVorderseiten.Checked Then
                         tbPrintCmd.CommandText = PrintCommand
                         If SortVorderseitenDescCheck.Checked Then
@@ -53,10 +53,10 @@ Partial Public Class fmDrucken
                             tbPrintCmd.CommandText &= txtSortVorderseiten
                         End If
                     Else
-                        tbPrintCmd.CommandText = PrintCommand
+                        tbPrintCmd.CommandText = PrintCommand & txtRueckseiten
                     End If
                 Else
-                    tbPrintCmd.CommandText = PrintCommand
+                    tbPrintCmd.CommandText = PrintCommand & txtSortSeiten
                 End If
 
                 Schritt = 8008
@@ -118,7 +118,7 @@ Partial Public Class fmDrucken
                 End If
 
                 n = CInt(tbPrintDr.Item(fnPosX))
-                b = CByte(tbPrintDr.Item(fnPosY))
+                b = CSng(tbPrintDr.Item(fnPosY))
                 c = CInt(tbPrintDr.Item(fnVons))
                 Dim Color As Color
                 Color = Color.FromArgb(CInt(tbPrintDr.Item(fnColor)))
@@ -184,7 +184,7 @@ Partial Public Class fmDrucken
             FormDr = FormCmd.ExecuteReader()
 
             While FormDr.Read
-                Form_Anfuegen()
+                DefSeitenRand()
 
                 'Seitenunter/rechtsrand einstellen
                 If Not PrintDocument1.DefaultPageSettings.Landscape Then
@@ -206,7 +206,7 @@ Partial Public Class fmDrucken
 
                 'Kopier text zeichnen
                 BodyFont = New Font(txtARIAL, 12, FontStyle.Regular)
-                AusgabeText = ""
+                AusgabeText = "DEMO"
                 Dim Textdiminsions As SizeF
                 Textdiminsions = g.MeasureString(AusgabeText, BodyFont)
                 XPos = CSng(nnn + 0.5 * n - 0.5 * Textdiminsions.Width)

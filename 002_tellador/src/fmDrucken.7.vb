@@ -28,7 +28,7 @@ Partial Public Class fmDrucken
                     FormSeite = CByte(0)
                 End If
                 ZeilenNr = 0
-                sSQL = CStr("SELECT * FROM " & liOrganizer.SelectedValue & ":" & SubSeite & ":" & FormSeite & ":")
+                sSQL = CStr("SELECT * FROM viDruckForm WHERE FormNr = " & liOrganizer.SelectedValue & " AND FormSubNr = " & SubSeite & " AND FormSeite = " & FormSeite)
                 FormCmd.CommandText = sSQL
                 FormDr = FormCmd.ExecuteReader
                 Call FormDr.Read()
@@ -133,13 +133,13 @@ Partial Public Class fmDrucken
             Drucken = True
         Catch ex As System.Data.DataException
             Beep()
-            MsgBox("" & Err.Number & Chr(12) & Err.Description)
+            MsgBox("Fehler beim Seitenwechsel: " & Err.Number & Chr(12) & Err.Description)
         Catch exOleDb As System.Data.OleDb.OleDbException
             Beep()
-            MsgBox("" & exOleDb.ErrorCode & "#įȡ" & Err.Number & Chr(12) & Err.Description)
+            MsgBox("Datenbankfehler beim Seitenwechsel: " & exOleDb.ErrorCode & "#įȡ" & Err.Number & Chr(12) & Err.Description)
         Catch exp As System.SystemException
             Beep()
-            MsgBox("" & Err.Number & Chr(12) & Err.Description)
+            MsgBox("Fehler beim Seitenwechsel: " & Err.Number & Chr(12) & Err.Description)
         End Try
     End Function
 
@@ -348,7 +348,7 @@ Partial Public Class fmDrucken
                 nexpage = Me.fcAddPrintLine(SeitenNr, SubSeite,
                     ZeilenNr, SubSeitenNr, XPos, YPos, tschrift.Name, tschrift.Size, fColorARGB, tschrift.Style, custext)
                 If Not nexpage Then
-                    MsgBox("")
+                    MsgBox("Die Druckzeile konnte nicht geschrieben werden.")
                     DruckeText = False : Exit Function
                 End If
             End If
@@ -370,12 +370,12 @@ Partial Public Class fmDrucken
                 DruckeText = True
             End If
         Catch ex As Exception
-            MsgBox("" & Err.Number & "!" & Err.Description)
+            MsgBox("Fehler beim Drucken einer Zeile: " & Err.Number & "!" & Err.Description)
             DruckeText = False
         End Try
     End Function 'DruckeText
 
-    Private Function WriteItempartsToAusgabeList(ByVal custext As String, ByVal custextitem As String) As Boolean
+    Private Function AddLine(ByVal custext As String, ByVal custextitem As String) As Boolean
         Dim dLength As Int32 = custextitem.Length
         If dLength > 0 Then
             Select Case custextitem

@@ -153,7 +153,7 @@ Partial Public Class fmDrucken
         Try
             tbCommand.Connection = New OleDb.OleDbConnection(My.Settings.garriMexConnectionString)
             tbCommand.Connection.Open()
-            tbCommand.CommandText = "Organizer:" & liOrganizer.SelectedValue & ":"
+            tbCommand.CommandText = "SELECT DefaultFontSize AS Schriftgrad, QuerFlag AS Querformat FROM tbDruckForm WHERE FormNr = " & liOrganizer.SelectedValue
             Dim dr As OleDb.OleDbDataReader = tbCommand.ExecuteReader(CommandBehavior.CloseConnection)
             While dr.Read()
                 sglFontSize = CSng(dr("Schriftgrad"))
@@ -243,13 +243,13 @@ Partial Public Class fmDrucken
         End If
         Try
             erStep = 12001
-            swFlatFile.WriteLine(SerNum.ToString & "" & iLine.ToString & "" & iZeile.ToString & "" & iSpalte.ToString & "" & sglXWidth.ToString & "" & sglYWidth.ToString & "" & PrintFName & "" & PrintFSize.ToString & "" & PrintFCol.ToString & "" & PrintFStyle.ToString & "" & PrintString)
+            swFlatFile.WriteLine(SerNum.ToString & vbTab & iLine.ToString & vbTab & iZeile.ToString & vbTab & iSpalte.ToString & vbTab & sglXWidth.ToString & vbTab & sglYWidth.ToString & vbTab & PrintFName & vbTab & PrintFSize.ToString & vbTab & PrintFCol.ToString & vbTab & PrintFStyle.ToString & vbTab & PrintString)
             boAddLineOK = True
         Catch SqlErrors As OleDb.OleDbException
-            MsgBox("" & Err.Number & vbCrLf & Err.Description & "" & erStep & "" & SerNum & "" & iLine & "" & iZeile & "" & iSpalte & "" & PrintString)
+            MsgBox("Fehler beim Schreiben der Druckzeile: " & Err.Number & vbCrLf & Err.Description & vbCrLf & erStep & vbCrLf & SerNum & vbCrLf & iLine & vbCrLf & iZeile & vbCrLf & iSpalte & vbCrLf & PrintString)
             boAddLineOK = False
         Catch ex As Exception
-            MsgBox("" & Err.Number & "" & erStep & vbCrLf & Err.Description)
+            MsgBox("Fehler beim Schreiben der Druckzeile: " & Err.Number & vbCrLf & erStep & vbCrLf & Err.Description)
             boAddLineOK = False
         End Try
         Return (boAddLineOK)
@@ -263,7 +263,7 @@ Partial Public Class fmDrucken
         Try
             TbCommand.Connection = New OleDb.OleDbConnection(My.Settings.garriMexConnectionString)
             TbCommand.Connection.Open()
-            sqlCmdString = "Reihenfolge:" & liRegisternamen.SelectedValue
+            sqlCmdString = "SELECT RegisterBuchstabe AS Ltd FROM tbRegisterBuchstabe WHERE RegisterNr = " & liRegisternamen.SelectedValue & " ORDER BY RegisterBuchstabe"
             TbCommand.CommandText = sqlCmdString
             TabReader = TbCommand.ExecuteReader()
             liTabFrom.Items.Clear()

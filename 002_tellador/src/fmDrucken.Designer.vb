@@ -89,74 +89,74 @@ Partial Class fmDrucken
         '
         resources.ApplyResources(Me.PrintPreviewDialog1, "PrintPreviewDialog1")
         Me.PrintPreviewDialog1.Document = Me.PrintDocument1
-        Me.PrintPreviewDialog1.Name = ""
+        Me.PrintPreviewDialog1.Name = "PrintPreviewDialog1"
         '
         'MenuStrip1
         '
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DruckerToolStripMenuItem, Me.PrintToolStripMenuItem, Me.PrintPreviewToolStripMenuItem})
         resources.ApplyResources(Me.MenuStrip1, "MenuStrip1")
-        Me.MenuStrip1.Name = ""
+        Me.MenuStrip1.Name = "MenuStrip1"
         '
         'DruckerToolStripMenuItem
         '
         Me.DruckerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PageSetupToolStripMenuItem, Me.BeendenToolStripMenuItem})
-        Me.DruckerToolStripMenuItem.Name = ""
+        Me.DruckerToolStripMenuItem.Name = "DruckerToolStripMenuItem"
         resources.ApplyResources(Me.DruckerToolStripMenuItem, "DruckerToolStripMenuItem")
         '
         'PageSetupToolStripMenuItem
         '
-        Me.PageSetupToolStripMenuItem.Name = ""
+        Me.PageSetupToolStripMenuItem.Name = "PageSetupToolStripMenuItem"
         resources.ApplyResources(Me.PageSetupToolStripMenuItem, "PageSetupToolStripMenuItem")
         '
         'BeendenToolStripMenuItem
         '
-        Me.BeendenToolStripMenuItem.Name = ""
+        Me.BeendenToolStripMenuItem.Name = "BeendenToolStripMenuItem"
         resources.ApplyResources(Me.BeendenToolStripMenuItem, "BeendenToolStripMenuItem")
         '
         'PrintToolStripMenuItem
         '
-        Me.PrintToolStripMenuItem.Name = ""
+        Me.PrintToolStripMenuItem.Name = "PrintToolStripMenuItem"
         resources.ApplyResources(Me.PrintToolStripMenuItem, "PrintToolStripMenuItem")
         '
         'PrintPreviewToolStripMenuItem
         '
-        Me.PrintPreviewToolStripMenuItem.Name = ""
+        Me.PrintPreviewToolStripMenuItem.Name = "PrintPreviewToolStripMenuItem"
         resources.ApplyResources(Me.PrintPreviewToolStripMenuItem, "PrintPreviewToolStripMenuItem")
         '
         'Label1
         '
         resources.ApplyResources(Me.Label1, "Label1")
-        Me.Label1.Name = ""
+        Me.Label1.Name = "Label1"
         '
         'liOrganizer
         '
         Me.liOrganizer.DataSource = Me.viHerstellerDruckformBindingSource
-        Me.liOrganizer.DisplayMember = ""
+        Me.liOrganizer.DisplayMember = "FormName"
         resources.ApplyResources(Me.liOrganizer, "liOrganizer")
         Me.liOrganizer.FormattingEnabled = True
-        Me.liOrganizer.Name = ""
-        Me.liOrganizer.ValueMember = ""
+        Me.liOrganizer.Name = "liOrganizer"
+        Me.liOrganizer.ValueMember = "FormNr"
         '
         'viHerstellerDruckformBindingSource
         '
-        Me.viHerstellerDruckformBindingSource.DataMember = ""
+        Me.viHerstellerDruckformBindingSource.DataMember = "viHerstellerDruckform"
         Me.viHerstellerDruckformBindingSource.DataSource = Me.garriMexDataSet
         '
         'garriMexDataSet
         '
-        Me.garriMexDataSet.DataSetName = ""
+        Me.garriMexDataSet.DataSetName = "garrimexDataSet"
         Me.garriMexDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'Label4
         '
         resources.ApplyResources(Me.Label4, "Label4")
-        Me.Label4.Name = ""
+        Me.Label4.Name = "Label4"
         '
         'lbStatus
         '
         resources.ApplyResources(Me.lbStatus, "lbStatus")
         Me.lbStatus.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbStatus.Name = ""
+        Me.lbStatus.Name = "lbStatus"
         '
         'GroupBoxRange
         '
@@ -167,57 +167,57 @@ Partial Class fmDrucken
         Me.GroupBoxRange.Controls.Add(Me.rbRangeSelect)
         Me.GroupBoxRange.Controls.Add(Me.rbRangeFull)
         resources.ApplyResources(Me.GroupBoxRange, "GroupBoxRange")
-        Me.GroupBoxRange.Name = ""
+        Me.GroupBoxRange.Name = "GroupBoxRange"
         Me.GroupBoxRange.TabStop = False
         '
         'lbTabTo
         '
         resources.ApplyResources(Me.lbTabTo, "lbTabTo")
-        Me.lbTabTo.Name = ""
+        Me.lbTabTo.Name = "lbTabTo"
         '
         'lbTabFrom
         '
         resources.ApplyResources(Me.lbTabFrom, "lbTabFrom")
-        Me.lbTabFrom.Name = ""
+        Me.lbTabFrom.Name = "lbTabFrom"
         '
         'liTabTo
         '
         resources.ApplyResources(Me.liTabTo, "liTabTo")
         Me.liTabTo.FormattingEnabled = True
-        Me.liTabTo.Name = ""
+        Me.liTabTo.Name = "liTabTo"
         '
         'liTabFrom
         '
         resources.ApplyResources(Me.liTabFrom, "liTabFrom")
         Me.liTabFrom.FormattingEnabled = True
-        Me.liTabFrom.Name = ""
+        Me.liTabFrom.Name = "liTabFrom"
         '
         'rbRangeSelect
         '
         resources.ApplyResources(Me.rbRangeSelect, "rbRangeSelect")
-        Me.rbRangeSelect.Name = ""
+        Me.rbRangeSelect.Name = "rbRangeSelect"
         Me.rbRangeSelect.TabStop = True
         Me.rbRangeSelect.UseVisualStyleBackColor = True
         '
         'rbRangeFull
         '
         resources.ApplyResources(Me.rbRangeFull, "rbRangeFull")
-        Me.rbRangeFull.Name = ""
+        Me.rbRangeFull.Name = "rbRangeFull"
         Me.rbRangeFull.TabStop = True
         Me.rbRangeFull.UseVisualStyleBackColor = True
         '
         'liRegisternamen
         '
         Me.liRegisternamen.DataSource = Me.viHerstellerRegisternameBindingSource
-        Me.liRegisternamen.DisplayMember = ""
+        Me.liRegisternamen.DisplayMember = "RegisterName"
         resources.ApplyResources(Me.liRegisternamen, "liRegisternamen")
         Me.liRegisternamen.FormattingEnabled = True
-        Me.liRegisternamen.Name = ""
-        Me.liRegisternamen.ValueMember = ""
+        Me.liRegisternamen.Name = "liRegisternamen"
+        Me.liRegisternamen.ValueMember = "RegisterNr"
         '
         'viHerstellerRegisternameBindingSource
         '
-        Me.viHerstellerRegisternameBindingSource.DataMember = ""
+        Me.viHerstellerRegisternameBindingSource.DataMember = "viHerstellerRegistername"
         Me.viHerstellerRegisternameBindingSource.DataSource = Me.garriMexDataSet
         '
         'GroupBoxDuplexMode
@@ -228,39 +228,39 @@ Partial Class fmDrucken
         Me.GroupBoxDuplexMode.Controls.Add(Me.rbDuplexRueckseiten)
         Me.GroupBoxDuplexMode.Controls.Add(Me.rbDuplexAuto)
         resources.ApplyResources(Me.GroupBoxDuplexMode, "GroupBoxDuplexMode")
-        Me.GroupBoxDuplexMode.Name = ""
+        Me.GroupBoxDuplexMode.Name = "GroupBoxDuplexMode"
         Me.GroupBoxDuplexMode.TabStop = False
         '
         'PrintDuplexCheck
         '
         resources.ApplyResources(Me.PrintDuplexCheck, "PrintDuplexCheck")
-        Me.PrintDuplexCheck.Name = ""
+        Me.PrintDuplexCheck.Name = "PrintDuplexCheck"
         Me.PrintDuplexCheck.UseVisualStyleBackColor = True
         '
         'SortVorderseitenDescCheck
         '
         resources.ApplyResources(Me.SortVorderseitenDescCheck, "SortVorderseitenDescCheck")
-        Me.SortVorderseitenDescCheck.Name = ""
+        Me.SortVorderseitenDescCheck.Name = "SortVorderseitenDescCheck"
         Me.SortVorderseitenDescCheck.UseVisualStyleBackColor = True
         '
         'rbDuplexVorderseiten
         '
         resources.ApplyResources(Me.rbDuplexVorderseiten, "rbDuplexVorderseiten")
-        Me.rbDuplexVorderseiten.Name = ""
+        Me.rbDuplexVorderseiten.Name = "rbDuplexVorderseiten"
         Me.rbDuplexVorderseiten.TabStop = True
         Me.rbDuplexVorderseiten.UseVisualStyleBackColor = True
         '
         'rbDuplexRueckseiten
         '
         resources.ApplyResources(Me.rbDuplexRueckseiten, "rbDuplexRueckseiten")
-        Me.rbDuplexRueckseiten.Name = ""
+        Me.rbDuplexRueckseiten.Name = "rbDuplexRueckseiten"
         Me.rbDuplexRueckseiten.TabStop = True
         Me.rbDuplexRueckseiten.UseVisualStyleBackColor = True
         '
         'rbDuplexAuto
         '
         resources.ApplyResources(Me.rbDuplexAuto, "rbDuplexAuto")
-        Me.rbDuplexAuto.Name = ""
+        Me.rbDuplexAuto.Name = "rbDuplexAuto"
         Me.rbDuplexAuto.TabStop = True
         Me.rbDuplexAuto.UseVisualStyleBackColor = True
         '
@@ -268,7 +268,7 @@ Partial Class fmDrucken
         '
         Me.bnPrint.BackColor = System.Drawing.Color.FromArgb(CType(CType(179, Byte), Integer), CType(CType(217, Byte), Integer), CType(CType(255, Byte), Integer))
         resources.ApplyResources(Me.bnPrint, "bnPrint")
-        Me.bnPrint.Name = ""
+        Me.bnPrint.Name = "bnPrint"
         Me.bnPrint.UseVisualStyleBackColor = False
         '
         'FontDialog1
@@ -287,13 +287,13 @@ Partial Class fmDrucken
         Me.tbFont.BackColor = System.Drawing.SystemColors.Window
         resources.ApplyResources(Me.tbFont, "tbFont")
         Me.tbFont.MaximumSize = New System.Drawing.Size(209, 28)
-        Me.tbFont.Name = ""
+        Me.tbFont.Name = "tbFont"
         Me.tbFont.ReadOnly = True
         '
         'bnFont
         '
         resources.ApplyResources(Me.bnFont, "bnFont")
-        Me.bnFont.Name = ""
+        Me.bnFont.Name = "bnFont"
         Me.bnFont.UseVisualStyleBackColor = True
         '
         'ColorDialog1
@@ -303,7 +303,7 @@ Partial Class fmDrucken
         'bnColor
         '
         resources.ApplyResources(Me.bnColor, "bnColor")
-        Me.bnColor.Name = ""
+        Me.bnColor.Name = "bnColor"
         Me.bnColor.UseVisualStyleBackColor = True
         '
         'GroupBoxFont
@@ -313,14 +313,14 @@ Partial Class fmDrucken
         Me.GroupBoxFont.Controls.Add(Me.bnFont)
         Me.GroupBoxFont.Controls.Add(Me.tbFont)
         resources.ApplyResources(Me.GroupBoxFont, "GroupBoxFont")
-        Me.GroupBoxFont.Name = ""
+        Me.GroupBoxFont.Name = "GroupBoxFont"
         Me.GroupBoxFont.TabStop = False
         '
         'bnColorBlack
         '
         Me.bnColorBlack.BackColor = System.Drawing.Color.Black
         resources.ApplyResources(Me.bnColorBlack, "bnColorBlack")
-        Me.bnColorBlack.Name = ""
+        Me.bnColorBlack.Name = "bnColorBlack"
         Me.bnColorBlack.UseVisualStyleBackColor = False
         '
         'GroupBoxFooting
@@ -330,33 +330,33 @@ Partial Class fmDrucken
         Me.GroupBoxFooting.Controls.Add(Me.rbPrintFootDateTime)
         Me.GroupBoxFooting.Controls.Add(Me.PrintFootTimeStampCheck)
         resources.ApplyResources(Me.GroupBoxFooting, "GroupBoxFooting")
-        Me.GroupBoxFooting.Name = ""
+        Me.GroupBoxFooting.Name = "GroupBoxFooting"
         Me.GroupBoxFooting.TabStop = False
         '
         'PrintFootFontCheck
         '
         resources.ApplyResources(Me.PrintFootFontCheck, "PrintFootFontCheck")
-        Me.PrintFootFontCheck.Name = ""
+        Me.PrintFootFontCheck.Name = "PrintFootFontCheck"
         Me.PrintFootFontCheck.UseVisualStyleBackColor = True
         '
         'rbPrintFootDateonly
         '
         resources.ApplyResources(Me.rbPrintFootDateonly, "rbPrintFootDateonly")
         Me.rbPrintFootDateonly.Checked = True
-        Me.rbPrintFootDateonly.Name = ""
+        Me.rbPrintFootDateonly.Name = "rbPrintFootDateonly"
         Me.rbPrintFootDateonly.TabStop = True
         Me.rbPrintFootDateonly.UseVisualStyleBackColor = True
         '
         'rbPrintFootDateTime
         '
         resources.ApplyResources(Me.rbPrintFootDateTime, "rbPrintFootDateTime")
-        Me.rbPrintFootDateTime.Name = ""
+        Me.rbPrintFootDateTime.Name = "rbPrintFootDateTime"
         Me.rbPrintFootDateTime.UseVisualStyleBackColor = True
         '
         'PrintFootTimeStampCheck
         '
         resources.ApplyResources(Me.PrintFootTimeStampCheck, "PrintFootTimeStampCheck")
-        Me.PrintFootTimeStampCheck.Name = ""
+        Me.PrintFootTimeStampCheck.Name = "PrintFootTimeStampCheck"
         Me.PrintFootTimeStampCheck.UseVisualStyleBackColor = True
         '
         'GroupBoxOptions
@@ -365,25 +365,25 @@ Partial Class fmDrucken
         Me.GroupBoxOptions.Controls.Add(Me.PrintNameCheck)
         Me.GroupBoxOptions.Controls.Add(Me.PrintAdrIdCheck)
         resources.ApplyResources(Me.GroupBoxOptions, "GroupBoxOptions")
-        Me.GroupBoxOptions.Name = ""
+        Me.GroupBoxOptions.Name = "GroupBoxOptions"
         Me.GroupBoxOptions.TabStop = False
         '
         'PrintSystemInfoCheck
         '
         resources.ApplyResources(Me.PrintSystemInfoCheck, "PrintSystemInfoCheck")
-        Me.PrintSystemInfoCheck.Name = ""
+        Me.PrintSystemInfoCheck.Name = "PrintSystemInfoCheck"
         Me.PrintSystemInfoCheck.UseVisualStyleBackColor = True
         '
         'PrintNameCheck
         '
         resources.ApplyResources(Me.PrintNameCheck, "PrintNameCheck")
-        Me.PrintNameCheck.Name = ""
+        Me.PrintNameCheck.Name = "PrintNameCheck"
         Me.PrintNameCheck.UseVisualStyleBackColor = True
         '
         'PrintAdrIdCheck
         '
         resources.ApplyResources(Me.PrintAdrIdCheck, "PrintAdrIdCheck")
-        Me.PrintAdrIdCheck.Name = ""
+        Me.PrintAdrIdCheck.Name = "PrintAdrIdCheck"
         Me.PrintAdrIdCheck.UseVisualStyleBackColor = True
         '
         'viHerstellerDruckformTableAdapter
@@ -396,7 +396,7 @@ Partial Class fmDrucken
         '
         'tbHerstellerBindingSource
         '
-        Me.tbHerstellerBindingSource.DataMember = ""
+        Me.tbHerstellerBindingSource.DataMember = "tbHersteller"
         Me.tbHerstellerBindingSource.DataSource = Me.garriMexDataSet
         '
         'TbHerstellerTableAdapter
@@ -406,7 +406,7 @@ Partial Class fmDrucken
         'ProgressBar1
         '
         resources.ApplyResources(Me.ProgressBar1, "ProgressBar1")
-        Me.ProgressBar1.Name = ""
+        Me.ProgressBar1.Name = "ProgressBar1"
         Me.ProgressBar1.Style = System.Windows.Forms.ProgressBarStyle.Continuous
         '
         'BackgroundWorker1
@@ -432,7 +432,7 @@ Partial Class fmDrucken
         Me.Controls.Add(Me.MenuStrip1)
         Me.KeyPreview = True
         Me.MainMenuStrip = Me.MenuStrip1
-        Me.Name = ""
+        Me.Name = "fmDrucken"
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
         CType(Me.viHerstellerDruckformBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

@@ -117,7 +117,7 @@ Partial Public Class fmDrucken
     'Flatfile
     Dim swFlatFile As StreamWriter
     Dim nHerstellerNr As Byte
-    Dim eDuplexModus As PrintMode
+    Dim eDuplexModus As Besitzer.DuplexModus
 
     Public Sub New()
         InitializeComponent()

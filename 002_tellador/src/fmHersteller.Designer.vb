@@ -70,7 +70,7 @@ Partial Class fmHersteller
         'liHersteller
         '
         Me.liHersteller.DataSource = Me.TbHerstellerBindingSource
-        Me.liHersteller.DisplayMember = "Hersteller"
+        Me.liHersteller.DisplayMember = "HerstellerName"
         resources.ApplyResources(Me.liHersteller, "liHersteller")
         Me.liHersteller.FormattingEnabled = True
         Me.liHersteller.Name = "liHersteller"
