@@ -1,0 +1,57 @@
+Imports tellador
+Imports R = a.b.c.Resources
+
+' Sammelloeschen fmAdressLoesch (Standardinstanz wie im Programm)
+Public Class BulkDeleteTests
+
+    Private Shared Function Open() As fmAdressLoesch
+        Global.tellador.My.MyProject.Forms.fmAdressLoesch = Nothing
+        Dim f = Global.tellador.My.MyProject.Forms.fmAdressLoesch
+        f.Show() : Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Function Delete(f As fmAdressLoesch, answer As DialogResult) As List(Of String)
+        f.DataGridView1.ClearSelection()
+        f.DataGridView1.Rows(0).Selected = True : f.DataGridView1.Rows(2).Selected = True
+        Return TestUtil.AnswerDialogs(answer, Sub() f.BindingNavigatorDeleteCustomItem.PerformClick())
+    End Function
+
+    <Fact>
+    Public Sub SelectedRowsAreDeletedAndSaved()
+        AddressBookTests.Seed()
+        Dim f = Open()
+        Assert.Equal({String.Format(R.strConfirmDeleteMultiQuest, vbCrLf)}, Delete(f, DialogResult.Yes))
+        f.TbSuccAdrBindingNavigatorSaveItem.PerformClick()
+        f.Close()
+        f = Open()
+        Assert.Equal(1, f.DataGridView1.Rows.Count)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DeclinedConfirmationKeepsTheRows()
+        AddressBookTests.Seed()
+        Dim f = Open()
+        Delete(f, DialogResult.No)
+        Assert.Equal(3, f.DataGridView1.Rows.Count)
+        Assert.Null(f.AdraxusrDataSet.tbSuccAdr.GetChanges())
+        f.Close()
+    End Sub
+
+    ' Die verdeckten Literale des Filters ergeben einen fehlerhaften Ausdruck: der Benutzer sieht die Fehlermeldung, alle Zeilen bleiben
+    <Fact>
+    Public Sub FilterShowsTheExpressionErrorAndShowAllClearsIt()
+        AddressBookTests.Seed()
+        Dim f = Open()
+        f.ToolStripFilterComboBox.Text = "Zeta AG"
+        Dim texts = TestUtil.AnswerDialogs(DialogResult.OK, Sub() f.ToolStripFilterButton.PerformClick())
+        Assert.Contains("Zeta", Assert.Single(texts))
+        Assert.Equal(3, f.DataGridView1.Rows.Count)
+        f.ToolStripShowAllButton.PerformClick()
+        Assert.Equal("", f.ToolStripFilterComboBox.Text)
+        Assert.Equal(3, f.TbSuccAdrBindingSource.Count)
+        f.Close()
+    End Sub
+
+End Class
