@@ -3,8 +3,10 @@ Option Explicit On
 Public Class fmInfo
     Sub New()
         InitializeComponent()
-        txVersion.Text = My.Application.Info.Version.ToString(2)
-        txBuild.Text = My.Application.Info.Version.ToString
+        With System.Reflection.Assembly.GetExecutingAssembly.GetName.Version
+            txVersion.Text = .ToString(2)
+            txBuild.Text = .ToString
+        End With
     End Sub
 
     Private Sub fmInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
