@@ -8,7 +8,7 @@ Partial Public Class fmImport
     Private Sub fmImport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dt As adraxusrDataSet.tbSuccAdrDataTable
         Dim col As DataColumn
-        a.q.SetMaxLength(Me)
+        SetMaxLength(Me)
         ' Cleared first so that loading the form again does not add a second copy of every field.
         lvZuord.Items.Clear()
         ' A new table is created only to read its column definitions. It holds no rows.
@@ -17,10 +17,10 @@ Partial Public Class fmImport
             ' Auto-increment columns are left out because the table assigns their values itself,
             ' so no source column can be mapped onto them. A table with one auto-increment key and
             ' 60 other columns gives 60 list entries.
-            If Not col.AutoIncrement Then
+            If Not col.AutoIncrement And FieldFromHeader(dgvTbSuccAdr, col.ColumnName).Length > 0 Then
                 ' Entries are added in the table's column order, so the list follows the schema
                 ' order.
-                lvZuord.Items.Add(Me.kr(dgvTbSuccAdr, col.ColumnName))
+                lvZuord.Items.Add(Me.FieldFromHeader(dgvTbSuccAdr, col.ColumnName))
             End If
         Next
         txImportPath.Clear()
@@ -44,12 +44,22 @@ Partial Public Class fmImport
     ''' mappings and the data in InDT. Keeping these steps ahead of the ka call means ka always
     ''' starts with empty import state.
     ''' </summary>
-    Private Sub SelectImportFile(ByVal sender As Object, ByVal e As System.EventArgs)
-        txImportPath.Text = v.nu("")
+    Private Sub SelectImportFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles bnOpen.Click
+        txImportPath.Text = nu("")
         ResetImport()
         ' Unlike ResetImport, this also empties InDT, so rows from the previous file are not mixed
         ' with those of the next one.
         InDT.Clear()
         ka(sender, e)
+    End Sub
+
+    ' Opens the chosen kind of source: an Outlook contacts folder or a file
+    Private Sub ka(ByVal sender As Object, ByVal e As System.EventArgs)
+        If rbOutlook.Checked Then BTOutlook_Click() Else BTImportPath_Click(sender, e)
+    End Sub
+
+    ' Standard mapping again (bnStandardZuordnung) or all mappings cleared (bnZuordLoesch)
+    Private Sub bnZuord_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bnStandardZuordnung.Click, bnZuordLoesch.Click
+        ResetZuord(sender Is bnStandardZuordnung)
     End Sub
 End Class

@@ -22,9 +22,9 @@ Partial Public Class fmImport
             Try
                 .Title = strMsgChooseImportFile
                 .Multiselect = False
-                .InitialDirectory = CStr(5)
+                .InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
                 .Filter = "Comma Seperated Text Files (*.csv)|*.csv;*.txt;*.dat"
-                .Filter += "|Excel Workbook (*.xlsx)|*.xlsx|Excel 97-2003-Worksheet (*.xls)|*xls|"
+                .Filter += "|Excel Workbook (*.xlsx)|*.xlsx|Excel 97-2003-Worksheet (*.xls)|*.xls|"
                 .Filter += "All Files (*.*)|*.*"
                 .FileName = ""
                 .AddExtension = True
@@ -82,7 +82,7 @@ Partial Public Class fmImport
         strFIPN = pFilePathname
         ext = New IO.FileInfo(strFIPN).Extension
 
-        Select Case ext
+        Select Case ext.ToLowerInvariant
             'Textfile
             Case "*ŷɺ͵", "*Šɱͷ", "*Ţɱ͢", "*ŷɣͣ"
                 'Textfile mit Feldtrenner wird importiert
@@ -100,7 +100,7 @@ Partial Public Class fmImport
                 End If
 
                 'Excel
-            Case "*ŻɮͲ", "*.xlsx", "*.xls", "*.xlsm"
+            Case "*ŻɮͲ", ".xlsx", ".xls", ".xlsm"
                 ' Excel-File mit der OleDbLib einlesen und DataTable-Objekt erstellen 
                 fmImportExcel.ShowDialog()
                 If pSettingsChanged Then
@@ -171,7 +171,7 @@ Partial Public Class fmImport
                 strLvI = lvZuord.Items(jLviZu).SubItems(0).Text
                 If strLvI.ToLower = lvImport.Items(iLviIm).SubItems(0).Text.ToString.ToLower.Replace("!", "").Replace(";", "").Replace(",", "").Replace(".", "") Then
                     'Feld in Sortierdictionary eintragen
-                    ZuDic.Add(lvImport.Items(iLviIm).SubItems(0).Text, GetSuccAdrFieldName(dgvTbSuccAdr, strLvI))
+                    ZuDic.Add(lvImport.Items(iLviIm).SubItems(0).Text, fctFieldFromHeader(dgvTbSuccAdr, strLvI))
                     'Feldeintragungen in der Zuordnungsliste ergänzen
                     If lvZuord.Items(jLviZu).SubItems.Count < ctSubsCount Then
                         lvZuord.Items(jLviZu).SubItems.Add(lvImport.Items(iLviIm).SubItems(0).Text)
@@ -191,9 +191,9 @@ Partial Public Class fmImport
             Case ImportQuelle.Undefined
                 MsgBox("Constellation is not defined.", MsgBoxStyle.OkOnly)
             Case Else
-                If Not ZuDic.ContainsValue("rcpt_to") And _
-                        Not ZuDic.ContainsValue("rcpt_con") And _
-                        Not ZuDic.ContainsValue("rcpt_adr") And _
+                If Not ZuDic.ContainsValue("Nachname") And _
+                        Not ZuDic.ContainsValue("Vorname") And _
+                        Not ZuDic.ContainsValue("Suchbegriff") And _
                         Not ZuDic.ContainsValue("CŭɱͯѠ") _
                         Then
                     'kein Suchbegriff-Feld zugeordnet
@@ -225,13 +225,13 @@ Partial Public Class fmImport
 #End Region
 
 #Region "Verarbeitung"
-    Private Sub StartImport(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StartImport(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnImportData.Click
         'Setzt die DataTable InDT55 um in tbSuccAdr und importiert
 
         Select Case ImportTableFull()
             Case False
             Case Else
-                Select Case MsgBox(String.Format(strQStartImport, ""), MsgBoxStyle.YesNo)
+                Select Case MsgBox(String.Format(strQStartImport, InDT.Rows.Count), MsgBoxStyle.YesNo)
                     Case vbYes
                         'Alle Zeilen aus InDT55 werden in tbSuccAdr importiert
                         If OFGInsertIntoAdressbase() Then
@@ -243,9 +243,9 @@ Partial Public Class fmImport
 
     End Sub
     Private Function OFGCreateImportData(ByRef bUndo As Boolean) As Boolean
-        'Ist noch kein Suchbegriff (rcpt_adr) zugeordnet, wird der DataTable InDT55 eine neue Spalte
+        'Ist noch kein Suchbegriff zugeordnet, wird der DataTable InDT55 eine neue Spalte
         'Suchbegriff an erster Stelle hinzugefügt.
-        'In die neue Spalte wird die Verknüpfung zweier anderer Eigenschaften (z.B. rcpt_to + rcpt_con)
+        'In die neue Spalte wird die Verknüpfung zweier anderer Eigenschaften (z.B. Nachname + Vorname)
         'oder eine einzelne Eigenschaft eingetragen.
 
         Dim blContains As Boolean
@@ -260,7 +260,7 @@ Partial Public Class fmImport
 
         'Prüfung Inhaltsqualitäten
         Try
-            blContains = ZuDic.ContainsValue("rcpt_adr")
+            blContains = ZuDic.ContainsValue("Suchbegriff")
             'letzte Prüfung, sind die Suchbegriffe eindeutig eingetragen?
             If Not blContains Then
                 bUndo = True
@@ -268,16 +268,16 @@ Partial Public Class fmImport
                 InDT.Columns.Add("Suchbgriff")
                 InDT.Columns("Suchbgriff").SetOrdinal(0) 'die Suchbegriff-Spalte an Stelle 1 verschieben
                 For Each key As String In ZuDic.Keys
-                    If ZuDic(key) = "rcpt_to" Then
+                    If ZuDic(key) = "Nachname" Then
                         strRCF = key
-                    ElseIf ZuDic(key) = "rcpt_con" Then
+                    ElseIf ZuDic(key) = "Vorname" Then
                         strRCN = key
                     ElseIf ZuDic(key) = "CŭɱͯѠ" Then
                         strSBR = key
                     End If
                 Next
 
-                ZuDic.Add("Suchbgriff", "rcpt_cpl")                     'temporär einfügen
+                ZuDic.Add("Suchbgriff", "Suchbegriff")                     'temporär einfügen
                 lCount = 0
                 For Each rowIDT1 As DataRow In InDT.Rows
                     lCount += 1
@@ -347,10 +347,10 @@ Partial Public Class fmImport
                                     strfr = strfr & ".ġ"
                             End Select
                             strfl = strfl & "Z" & ZuDic.Item(key) & "\"
-                            strfr = strfr & tbSAdrFieldsNQ(rowTmp, key, ZuDic.Item(key), adraxusrTbSAdr)
+                            strfr = strfr & FillFld(rowTmp, key, ZuDic.Item(key), adraxusrTbSAdr)
                         Next
 
-                        strCI = "" & strfl & "" & strfr & "("
+                        strCI = "INSERT INTO tbSuccAdr (" & strfl & ") VALUES (" & strfr & "("
                         cmI.CommandText = strCI
                         cmI.ExecuteNonQuery()
                     Next

@@ -40,7 +40,7 @@ Partial Public Class fmImport
                         Case "pűɷͤ", "fūɯ", "mů", "/İ", "zŧɲ", "lŷɨ", "hŠ"
                             FillFld = "Pűɷͤ"
                         Case Else
-                            FillFld = ""
+                            FillFld = "False"
                     End Select
                 Case "@Ţɶͤ"
                     MsgBox("" & dt.Columns.Item(sFld).DataType.Name)
@@ -64,8 +64,8 @@ Partial Public Class fmImport
         Dim X As Integer = lv.PointToClient(New Point(e.X, e.Y)).X
         Dim Y As Integer = lv.PointToClient(New Point(e.X, e.Y)).Y
 
-        If e.Data.GetDataPresent("", False) Then
-            Dim sItem As ListViewItem = CType(e.Data.GetData(""), ListViewItem)
+        If e.Data.GetDataPresent(GetType(ListViewItem)) Then
+            Dim sItem As ListViewItem = CType(e.Data.GetData(GetType(ListViewItem)), ListViewItem)
             Dim tItem As ListViewItem = CType(sender, ListView).GetItemAt(X, Y)
 
             If tItem IsNot Nothing AndAlso sItem.ListView.Name <> tItem.ListView.Name Then
@@ -95,7 +95,7 @@ Partial Public Class fmImport
     End Sub
 
     Private Sub Drag1(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lvImport.DragEnter
-        Dim Item As ListViewItem = CType(e.Data.GetData(""), ListViewItem)
+        Dim Item As ListViewItem = CType(e.Data.GetData(GetType(ListViewItem)), ListViewItem)
         If Item.SubItems.Count > 1 AndAlso Item.SubItems(1).Text.Length > 0 Then
             e.Effect = DragDropEffects.All
         Else
@@ -105,7 +105,7 @@ Partial Public Class fmImport
 
     Private Sub ImportDragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lvImport.DragDrop
         Dim selind As Integer = lvZuord.SelectedIndices.Item(0)
-        Dim sItem As ListViewItem = CType(e.Data.GetData(""), ListViewItem)
+        Dim sItem As ListViewItem = CType(e.Data.GetData(GetType(ListViewItem)), ListViewItem)
 
         If sItem.SubItems.Count = 2 And selind > -1 Then
             CacheZuordAdd(sItem.SubItems(1).Text, sItem.SubItems(0).Text, selind, False)
@@ -177,12 +177,16 @@ Partial Public Class fmImport
         ImportData(True)
     End Sub
 
-    Private Sub CancelForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportData(ByVal bTestOnly As Boolean)
+        If bTestOnly Then goAction(Me, EventArgs.Empty) Else StartImport(Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub CancelForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnCancel.Click
         Close()
     End Sub
 
-    Private Sub goAction(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If checkPlausi() Then
+    Private Sub goAction(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnPreview.Click
+        If ImportTableFull() Then
             TransData()
         End If
     End Sub
@@ -191,7 +195,7 @@ Partial Public Class fmImport
         Dim bSpeichernEnde As Boolean
         Dim i As Integer = 0
         TransData = False
-        If InitPreview(bSpeichernEnde) Then
+        If OFGCreateImportData(bSpeichernEnde) Then
             lCountIn = 0
             lCountOut = 0
             Try
@@ -214,23 +218,28 @@ Partial Public Class fmImport
                 fmImportPreview.ShowDialog()
 
                 If bSpeichernEnde Then
-                    Me.ExportData(bSpeichernEnde)
+                    Me.DeleteSuchbegriffZufAndColumn(bSpeichernEnde)
                 End If
 
                 TransData = True
             Catch ex As Exception
                 MsgBox(String.Format(My.Resources.StrMsgImportException, Err.Number, vbTab, lCountIn, vbTab, vbTab) & "" & Err.Description, MsgBoxStyle.OkOnly, "")
                 If bSpeichernEnde Then
-                    Me.ExportData(bSpeichernEnde)
+                    Me.DeleteSuchbegriffZufAndColumn(bSpeichernEnde)
                 End If
             End Try
         End If
     End Function
 
-    Private Sub ClearImportSetting(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearImportSetting(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbOutlook.CheckedChanged
         txImportPath.Text = ""
         ClearAllListViews()
         InDT.Clear()
+    End Sub
+
+    Private Sub ClearAllListViews()
+        lvImport.Items.Clear()
+        ResetZuord(False)
     End Sub
 
 #End Region

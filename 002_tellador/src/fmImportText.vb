@@ -63,16 +63,16 @@ Public Class fmImportText
             Select Case i
                 Case 0
                     If lsLine.Contains(Chr(8)) Then
-                        liFormat.SelectedIndex = liFormat.FindStringExact("////") ' tabulator-delimited
+                        liFormat.SelectedIndex = liFormat.FindStringExact("TabDelimited") ' tabulator-delimited
                         cbDelimiter.Text = Chr(8)
                     ElseIf lsLine.Contains("}") Then
-                        liFormat.SelectedIndex = liFormat.FindStringExact("") ' curly brackets
+                        liFormat.SelectedIndex = liFormat.FindStringExact("Delimited") ' curly brackets
                         cbDelimiter.Text = "}"
                     ElseIf lsLine.Contains(":") Then
-                        liFormat.SelectedIndex = liFormat.FindStringExact(":") ' semicolon
+                        liFormat.SelectedIndex = liFormat.FindStringExact("Delimited") ' semicolon
                         cbDelimiter.Text = ":"
                     ElseIf lsLine.Contains("-") Then
-                        liFormat.SelectedIndex = liFormat.FindStringExact("////") ' fixed length
+                        liFormat.SelectedIndex = liFormat.FindStringExact("Delimited") ' fixed length
                         cbDelimiter.Text = "-"
                     End If
                 Case Else
@@ -128,29 +128,29 @@ Public Class fmImportText
         Try
             Dim sHeader As String
             If CheckBoxHeader.Checked Then
-                sHeader = ""
+                sHeader = "True"
             Else
-                sHeader = ""
+                sHeader = "False"
             End If
 
             Dim fiImport As New FileInfo(fmImport.pFilePathname)
-            Dim fiSchema As New FileInfo(fiImport.DirectoryName & "")
+            Dim fiSchema As New FileInfo(Path.Combine(fiImport.DirectoryName, "schema.ini"))
             If fiSchema.Exists Then
                 fiSchema.Delete()
             End If
 
             Dim mySW As New StreamWriter(fiSchema.ToString, False, myEncoding)
-            mySW.WriteLine("" & fiImport.Name.ToString & "")
-            mySW.WriteLine("" & sHeader)
-            If liFormat.SelectedItem.ToString = "" Then
-                mySW.WriteLine("" & cbDelimiter.Text.ToString & "")
+            mySW.WriteLine("[" & fiImport.Name.ToString & "]")
+            mySW.WriteLine("ColNameHeader=" & sHeader)
+            If liFormat.SelectedItem.ToString = "Delimited" Then
+                mySW.WriteLine("Format=Delimited(" & cbDelimiter.Text.ToString & ")")
             Else
-                mySW.WriteLine("" & liFormat.SelectedItem.ToString)
+                mySW.WriteLine("Format=" & liFormat.SelectedItem.ToString)
             End If
-            If liFormat.SelectedItem.ToString = "" And cbDelimiter.Text.ToString = decimalSeparator Then
-                mySW.WriteLine("" & groupSeparator)
+            If liFormat.SelectedItem.ToString = "Delimited" And cbDelimiter.Text.ToString = decimalSeparator Then
+                mySW.WriteLine("DecimalSymbol=" & groupSeparator)
             End If
-            mySW.WriteLine("" & liCharSet.SelectedItem.ToString)
+            mySW.WriteLine("CharacterSet=" & liCharSet.SelectedItem.ToString)
             mySW.WriteLine("")
             mySW.Close()
             mySW = Nothing
@@ -170,7 +170,7 @@ Public Class fmImportText
     ' ******************** in Format changed ********************
     Private Sub ListBox1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles liFormat.SelectedValueChanged
         Select Case Me.liFormat.SelectedItem.ToString
-            Case ""
+            Case "Delimited"
                 Me.cbDelimiter.Visible = True
                 lbDelimiter.Visible = True
             Case Else
@@ -251,7 +251,7 @@ Public Class fmImportText
 
     Private Sub lbDelimiterValidating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cbDelimiter.Validating
         If Me.cbDelimiter.Text.Length > 1 Then
-            Select Case MsgBox("")
+            Select Case MsgBox("Als Trennzeichen ist nur ein Zeichen erlaubt.")
             End Select
 
             e.Cancel = True
