@@ -238,7 +238,7 @@ Partial Public Class adraxusrDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = ""
+            Me.TableName = "tbSuccAdr"
             Me.BeginInit
             Me.InitClass
             Me.EndInit

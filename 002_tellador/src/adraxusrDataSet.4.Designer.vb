@@ -187,10 +187,10 @@ Partial Public Class adraxusrDataSet
             Me.columnHauptTelefon = MyBase.Columns("HauptTelefon")
             Me.columnISDN = MyBase.Columns("ISDN")
             Me.columnPartner = MyBase.Columns("Partner")
-            Me.columnAnlageDat = MyBase.Columns("AnlageDatum")
-            Me.columnAnlageUsr = MyBase.Columns("AnlageUser")
-            Me.columnAenderDat = MyBase.Columns("AenderDatum")
-            Me.columnAenderUsr = MyBase.Columns("AenderUser")
+            Me.columnAnlageDat = MyBase.Columns("AnlageDat")
+            Me.columnAnlageUsr = MyBase.Columns("AnlageUsr")
+            Me.columnAenderDat = MyBase.Columns("AenderDat")
+            Me.columnAenderUsr = MyBase.Columns("AenderUsr")
         End Sub
         
     End Class

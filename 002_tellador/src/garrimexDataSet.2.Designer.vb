@@ -3,7 +3,7 @@ Partial Public Class garrimexDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub InitClass()
-        Me.DataSetName = ""
+        Me.DataSetName = "garrimexDataSet"
         Me.Prefix = ""
         Me.Namespace = ""
         Me.EnforceConstraints = true
@@ -28,20 +28,20 @@ Partial Public Class garrimexDataSet
         MyBase.Tables.Add(Me.tableviHerstellerDruckform)
         Me.tableviHerstellerRegistername = New viHerstellerRegisternameDataTable()
         MyBase.Tables.Add(Me.tableviHerstellerRegistername)
-        Me.relationtbDruckFormtbDruckFormSub = New Global.System.Data.DataRelation("", New Global.System.Data.DataColumn() {Me.tabletbDruckForm.FormNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbDruckFormSub.FormNrColumn}, false)
+        Me.relationtbDruckFormtbDruckFormSub = New Global.System.Data.DataRelation("tbDruckFormtbDruckFormSub", New Global.System.Data.DataColumn() {Me.tabletbDruckForm.FormNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbDruckFormSub.FormNrColumn}, false)
         Me.Relations.Add(Me.relationtbDruckFormtbDruckFormSub)
-        Me.relationtbDruckFormtbHerstellerDruckform = New Global.System.Data.DataRelation("", New Global.System.Data.DataColumn() {Me.tabletbDruckForm.FormNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbHerstellerDruckform.FormNrColumn}, false)
+        Me.relationtbDruckFormtbHerstellerDruckform = New Global.System.Data.DataRelation("tbDruckFormtbHerstellerDruckform", New Global.System.Data.DataColumn() {Me.tabletbDruckForm.FormNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbHerstellerDruckform.FormNrColumn}, false)
         Me.Relations.Add(Me.relationtbDruckFormtbHerstellerDruckform)
-        Me.relationtbHerstellertbHerstellerDruckform = New Global.System.Data.DataRelation("", New Global.System.Data.DataColumn() {Me.tabletbHersteller.HerstellerNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbHerstellerDruckform.HerstellerNrColumn}, false)
+        Me.relationtbHerstellertbHerstellerDruckform = New Global.System.Data.DataRelation("tbHerstellertbHerstellerDruckform", New Global.System.Data.DataColumn() {Me.tabletbHersteller.HerstellerNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbHerstellerDruckform.HerstellerNrColumn}, false)
         Me.Relations.Add(Me.relationtbHerstellertbHerstellerDruckform)
-        Me._relation_57ECE252_D713_4FD5_8268_9DE30C6FCE95_ = New Global.System.Data.DataRelation("", New Global.System.Data.DataColumn() {Me.tabletbHersteller.HerstellerNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbHerstellerRegister.HerstellerNrColumn}, false)
+        Me._relation_57ECE252_D713_4FD5_8268_9DE30C6FCE95_ = New Global.System.Data.DataRelation("_57ECE252_D713_4FD5_8268_9DE30C6FCE95_", New Global.System.Data.DataColumn() {Me.tabletbHersteller.HerstellerNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbHerstellerRegister.HerstellerNrColumn}, false)
         Me.Relations.Add(Me._relation_57ECE252_D713_4FD5_8268_9DE30C6FCE95_)
-        Me._relation_70867E67_DF76_45AF_AE4F_FE065963B1EA_ = New Global.System.Data.DataRelation("", New Global.System.Data.DataColumn() {Me.tabletbRegisterName.RegisterNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbHerstellerRegister.RegisterNrColumn}, false)
+        Me._relation_70867E67_DF76_45AF_AE4F_FE065963B1EA_ = New Global.System.Data.DataRelation("_70867E67_DF76_45AF_AE4F_FE065963B1EA_", New Global.System.Data.DataColumn() {Me.tabletbRegisterName.RegisterNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbHerstellerRegister.RegisterNrColumn}, false)
         Me.Relations.Add(Me._relation_70867E67_DF76_45AF_AE4F_FE065963B1EA_)
-        Me._relation_5A7DD339_5439_4ABC_B546_4D611BDE3EE8_ = New Global.System.Data.DataRelation("", New Global.System.Data.DataColumn() {Me.tabletbRegisterName.RegisterNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbRegisterBuchstabe.RegisterNrColumn}, false)
+        Me._relation_5A7DD339_5439_4ABC_B546_4D611BDE3EE8_ = New Global.System.Data.DataRelation("_5A7DD339_5439_4ABC_B546_4D611BDE3EE8_", New Global.System.Data.DataColumn() {Me.tabletbRegisterName.RegisterNrColumn}, New Global.System.Data.DataColumn() {Me.tabletbRegisterBuchstabe.RegisterNrColumn}, false)
         Me.Relations.Add(Me._relation_5A7DD339_5439_4ABC_B546_4D611BDE3EE8_)
-        Me.ExtendedProperties.Add("", "")
-        Me.ExtendedProperties.Add("", "")
+        Me.ExtendedProperties.Add("CodeGenerationLanguage", "vb")
+        Me.ExtendedProperties.Add("TypedDataSetGeneratorGeneratedCode", "true")
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -173,7 +173,7 @@ Partial Public Class garrimexDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = ""
+            Me.TableName = "tbDruckForm"
             Me.BeginInit
             Me.InitClass
             Me.EndInit

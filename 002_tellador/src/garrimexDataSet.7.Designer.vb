@@ -200,7 +200,7 @@ Partial Public Class garrimexDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "tb_RegisterName"
+            Me.TableName = "tbRegisterName"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
