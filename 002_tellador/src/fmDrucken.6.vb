@@ -38,7 +38,7 @@ Partial Public Class fmDrucken
                 Schritt = 8005
                 tbPrintCmd.Connection = New OleDb.OleDbConnection(txtMICROSOFT_JET_OLEDB_4_0_DATA_SOURCE & pFlatFileName.DirectoryName & txtMICROSOFT_JET_OLEDB_4_0_EXTENDED_PROPERTIES_TEXT)
                 Schritt = 8006
-                Dim PrintCommand As String = "select * from T" & pFlatFileName.Name & txtDOT
+                Dim PrintCommand As String = "select * from [" & pFlatFileName.Name & "]" & txtDOT
 
                 tbPrintCmd.Connection.Open()
                 Schritt = 8007
@@ -188,11 +188,11 @@ Partial Public Class fmDrucken
 
                 'Seitenunter/rechtsrand einstellen
                 If Not PrintDocument1.DefaultPageSettings.Landscape Then
-                    SeitenUntergrenze = PrintDocument1.DefaultPageSettings.PrintableArea.Bottom - RandUnten
-                    SeiteRechterRandPos = PrintDocument1.DefaultPageSettings.PrintableArea.Right - RandRechts
+                    SeitenUntergrenze = PrintBereich.Bottom - RandUnten
+                    SeiteRechterRandPos = PrintBereich.Right - RandRechts
                 Else
-                    SeitenUntergrenze = PrintDocument1.DefaultPageSettings.PrintableArea.Right - RandUnten
-                    SeiteRechterRandPos = PrintDocument1.DefaultPageSettings.PrintableArea.Bottom - RandRechts
+                    SeitenUntergrenze = PrintBereich.Right - RandUnten
+                    SeiteRechterRandPos = PrintBereich.Bottom - RandRechts
                 End If
 
                 'Rechteck zeichnen
@@ -232,8 +232,8 @@ Partial Public Class fmDrucken
         Dim HorizontalWidth As Single
         Dim VerticalWidth As Single
         Dim sb As StringBuilder
-        HorizontalWidth = PrintDocument1.DefaultPageSettings.PrintableArea.Width
-        VerticalWidth = PrintDocument1.DefaultPageSettings.PrintableArea.Height
+        HorizontalWidth = PrintBereich.Width
+        VerticalWidth = PrintBereich.Height
 
         sb = New StringBuilder
         Try

@@ -66,24 +66,24 @@ Partial Public Class fmDrucken
                 FormDr.Close()
                 If Not PrintDocument1.DefaultPageSettings.Landscape Then
                     If bFooting Then
-                        footsize = PrintDocument1.DefaultPageSettings.PrintableArea.Bottom - RandUnten - RandOben
+                        footsize = PrintBereich.Bottom - RandUnten - RandOben
                         iSSeite = CShort(footsize / ZeilenHoeheBody)
                         footpos = ZeilenHoeheBody * iSSeite + RandOben
                         SeitenUntergrenze = footpos - ZeilFaktorAbstandFuss * ZeilenHoeheBody
                     Else
-                        SeitenUntergrenze = PrintDocument1.DefaultPageSettings.PrintableArea.Bottom - RandUnten
+                        SeitenUntergrenze = PrintBereich.Bottom - RandUnten
                     End If
-                    SeiteRechterRandPos = PrintDocument1.DefaultPageSettings.PrintableArea.Right - RandRechts
+                    SeiteRechterRandPos = PrintBereich.Right - RandRechts
                 Else
                     If bFooting Then
-                        footsize = PrintDocument1.DefaultPageSettings.PrintableArea.Right - RandUnten - RandOben
+                        footsize = PrintBereich.Right - RandUnten - RandOben
                         iSSeite = CShort(footsize / ZeilenHoeheBody)
                         footpos = ZeilenHoeheBody * iSSeite + RandOben
                         SeitenUntergrenze = footpos - ZeilFaktorAbstandFuss * ZeilenHoeheBody
                     Else
-                        SeitenUntergrenze = PrintDocument1.DefaultPageSettings.PrintableArea.Right - RandUnten
+                        SeitenUntergrenze = PrintBereich.Right - RandUnten
                     End If
-                    SeiteRechterRandPos = PrintDocument1.DefaultPageSettings.PrintableArea.Bottom - RandRechts
+                    SeiteRechterRandPos = PrintBereich.Bottom - RandRechts
                 End If
                 YPos = CSng(RandOben)
                 XPos = CSng(RandLinks)
@@ -142,6 +142,16 @@ Partial Public Class fmDrucken
             MsgBox("Fehler beim Seitenwechsel: " & Err.Number & Chr(12) & Err.Description)
         End Try
     End Function
+
+    'Druckbarer Bereich; Mono liefert PrintableArea leer, dann gilt das ganze Blatt
+    Private ReadOnly Property PrintBereich As RectangleF
+        Get
+            With PrintDocument1.DefaultPageSettings
+                If .PrintableArea.IsEmpty Then Return New RectangleF(0, 0, .PaperSize.Width, .PaperSize.Height)
+                Return .PrintableArea
+            End With
+        End Get
+    End Property
 
     Private Sub DefSeitenRand()
         RandOben = CDbl(FormDr(tx.F_Top) / 0.254)

@@ -81,11 +81,12 @@ Module fmDruckenConst
     Public Const txtSELECT As String = "SELECT * FROM viDruckForm WHERE FormNr = "
     Public Const txtT As String = " AND FormSeite = "
     Public Const txtDOT As String = " "
-    ' Druckzeilen: nur Vorderseiten (ungerade SeitenNr), auf- oder absteigend; nur Rückseiten (gerade)
-    Public Const txtSortVorderseiten As String = "WHERE F1 MOD 2 = 1 ORDER BY F1"
-    Public Const txtSortVorderseitenDesc As String = "WHERE F1 MOD 2 = 1 ORDER BY F1 DESC"
-    Public Const txtRueckseiten As String = "WHERE F1 MOD 2 = 0 ORDER BY F1"
+    ' Druckzeilen nach SeitenNr (F1): alle; nur Vorderseiten (ungerade), auf- oder absteigend; nur Rückseiten (gerade)
+    ' (WHERE als DataColumn-Ausdruck des Text-Treibers, stubs/JetFileDrivers.vb)
     Public Const txtSortSeiten As String = "ORDER BY F1"
+    Public Const txtSortVorderseiten As String = "WHERE Convert(F1, 'System.Int32') % 2 = 1 ORDER BY F1"
+    Public Const txtSortVorderseitenDesc As String = "WHERE Convert(F1, 'System.Int32') % 2 = 1 ORDER BY F1 DESC"
+    Public Const txtRueckseiten As String = "WHERE Convert(F1, 'System.Int32') % 2 = 0 ORDER BY F1"
     Public Const txtMICROSOFT_JET_OLEDB_4_0_DATA_SOURCE As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source="
     Public Const txtMICROSOFT_JET_OLEDB_4_0_EXTENDED_PROPERTIES_TEXT As String = ";Extended Properties=""text;HDR=No;FMT=TabDelimited"""
 
