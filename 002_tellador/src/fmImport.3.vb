@@ -231,7 +231,7 @@ Partial Public Class fmImport
         Select Case ImportTableFull()
             Case False
             Case Else
-                Select Case MsgBox(String.Format(strQStartImport, InDT.Rows.Count), MsgBoxStyle.YesNo)
+                Select Case MsgBox(String.Format(strQStartImport, ""), MsgBoxStyle.YesNo)
                     Case vbYes
                         'Alle Zeilen aus InDT55 werden in tbSuccAdr importiert
                         If OFGInsertIntoAdressbase() Then
