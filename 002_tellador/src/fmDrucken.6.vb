@@ -20,6 +20,8 @@ Partial Public Class fmDrucken
         Dim FontStyle As FontStyle
 
         Dim g As Graphics = e.Graphics
+        'Mono zeichnet Text auf dem Drucker in Punkt statt in 1/100 Zoll: dort alles in Punkt (1/100 Zoll = 0,72 Punkt)
+        If Not PrintDocument1.PrintController.IsPreview Then g.PageUnit = GraphicsUnit.Point : g.ScaleTransform(0.72F, 0.72F)
 
         If Not bPrePrintDone Then
             'Zeilen Höhe der "Body" Schrift berechnen
