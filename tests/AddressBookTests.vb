@@ -11,9 +11,9 @@ Public Class AddressBookTests
     Friend Shared Function Seed() As adraxusrDataSet.tbSuccAdrDataTable
         TestUtil.UseTempData()
         Dim t As New adraxusrDataSet.tbSuccAdrDataTable
-        For Each a In Rows
+        For Each x In Rows
             Dim r = t.NewtbSuccAdrRow
-            r.Suchbegriff = a(0) : r.Vorname = a(1) : r.Nachname = a(2) : r.PLZGeschaeft = a(3) : r.TelefonPrivat = a(4)
+            r.Suchbegriff = x(0) : r.Vorname = x(1) : r.Nachname = x(2) : r.PLZGeschaeft = x(3) : r.TelefonPrivat = x(4) : r.Privat = False
             t.AddtbSuccAdrRow(r)
         Next
         Call New adraxusrDataSetTableAdapters.tbSuccAdrTableAdapter().Update(t)
@@ -83,7 +83,7 @@ Public Class AddressBookTests
         Assert.Equal("", f.TbSuccAdrBindingSource.Filter)
         Assert.Equal(4, f.TbSuccAdrBindingSource.Count)
         Assert.False(f.TSMoveNextItem.Visible)
-        Assert.NotEqual("", f.tbAnlageDat.Text)
+        Assert.Equal("", f.SuchbegriffComboBox.Text)   ' der neue Eintrag ist der aktuelle
         Dim texts = TestUtil.AnswerDialogs(DialogResult.Yes, Sub() Key(f, Keys.Escape))
         Assert.Equal({String.Format(R.strConfirmCancelAddQuest, vbFormFeed)}, texts)
         Assert.Equal(3, f.TbSuccAdrBindingSource.Count)
@@ -110,7 +110,7 @@ Public Class AddressBookTests
         f.VornameTextBox.Focus() : f.VornameTextBox.Text = "Johann" : f.NachnameTextBox.Focus() : Application.DoEvents()
         Dim texts = TestUtil.AnswerDialogs(DialogResult.OK, Sub() Key(f, Keys.Control Or Keys.S))
         Assert.Contains("DŠɱ͋ѥ", Assert.Single(texts))
-        Assert.Equal("Hans", New adraxusrDataSetTableAdapters.tbSuccAdrTableAdapter().GetData().First(Function(r) r.Suchbegriff = "Muster, Hans").Vorname)
+        Assert.Equal("Hans", New adraxusrDataSetTableAdapters.tbSuccAdrTableAdapter().GetData().Select("Suchbegriff = 'Muster, Hans'")(0)("Vorname"))
         Done(f)
     End Sub
 

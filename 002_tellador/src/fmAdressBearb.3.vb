@@ -219,6 +219,10 @@ Partial Public Class fmAdressBearb
   ' Refresh the fields and show the delete button while an added item is not cancelled
   Private Sub CurrentDataRowChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
       Handles TbSuccAdrBindingSource.CurrentChanged, DataGridView1.Sorted
+    ' Mono meldet CurrentChanged, bevor die Bindungen die Felder des neuen Eintrags gefuellt haben
+    For Each b As Binding In Me.BindingContext(Me.TbSuccAdrBindingSource).Bindings
+      b.ReadValue()
+    Next
     SetAllFields()
     Me.TabControl1.SelectedTab = Me.TabPageGeneral
     Select Case (Me.bAddingNew And (Not Me.bCancelAdd))
@@ -226,6 +230,11 @@ Partial Public Class fmAdressBearb
         Me.TSDeleteCustomItem.Visible = True
         Me.TabControl1.Visible = True
     End Select
+  End Sub
+
+  ' Mono stellt nach AddNew nicht auf den neuen Eintrag
+  Private Sub NewItem_Added(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles TbSuccAdrBindingSource.ListChanged
+    If Me.bAddingNew And e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then Me.TbSuccAdrBindingSource.Position = e.NewIndex
   End Sub
 
   ' Compose the full name in tbName from its parts
