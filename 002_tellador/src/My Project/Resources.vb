@@ -39,8 +39,6 @@ Namespace My
             End Get
         End Property
 
-        Friend ReadOnly Property Space As String = ResourceManager.GetString("Space")
-        Friend ReadOnly Property Comma As String = ResourceManager.GetString("Comma")
         Friend ReadOnly Property strNameSep As String = ResourceManager.GetString("strNameSep")
         Friend ReadOnly Property strSingleSpace As String = ResourceManager.GetString("strSingleSpace")
         Friend ReadOnly Property strFuelSep As String = ResourceManager.GetString("strFuelSep")
