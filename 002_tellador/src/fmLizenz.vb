@@ -43,6 +43,7 @@ Public Class fmLizenz
     Private Sub fmAbout_FormClosing(ByVal sender As Object, _
                                     ByVal e As System.Windows.Forms.FormClosingEventArgs) _
                                     Handles Me.FormClosing
+        e.Cancel = False
         fcSetLicenseType()
     End Sub
 #End Region
