@@ -3,15 +3,6 @@ Imports EvreDex
 
 Public Class EnKoderTests
 
-    ' Eigener Registry-Speicher: Mono liest MONO_REGISTRY_PATH beim ersten Registry-Zugriff im Prozess
-    Public Shared Sub OwnRegistry()
-        If Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH") Is Nothing Then
-            Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", IO.Path.Combine(IO.Path.GetTempPath(), "tellador-reg-" & Guid.NewGuid.ToString("N")))
-        End If
-        Registry.LocalMachine.OpenSubKey("Software")
-        Assert.True(IO.Directory.Exists(IO.Path.Combine(Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH"), "LocalMachine")), "Registry nicht im eigenen Speicher")
-    End Sub
-
     ' Fehlender, fehlerhafter und abgelaufener (2000-01-01) Startwert unter einem eigenen Testschluessel
     <Theory>
     <InlineData(Nothing, 1)>

@@ -3,7 +3,7 @@ Imports tellador
 Public Class LicenceTests
 
     Sub New()
-        EnKoderTests.OwnRegistry()
+        OwnRegistry()
     End Sub
 
     <Fact>

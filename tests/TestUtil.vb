@@ -3,8 +3,18 @@
 ' Gemeinsame Hilfen der Tests: eigene Datenbanken in einem Temp-Ordner, Antworten auf modale Dialoge.
 Public Module TestUtil
 
+    ' Eigener Registry-Speicher: Mono liest MONO_REGISTRY_PATH beim ersten Registry-Zugriff im Prozess
+    Public Sub OwnRegistry()
+        If Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH") Is Nothing Then
+            Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", IO.Path.Combine(IO.Path.GetTempPath(), "tellador-reg-" & Guid.NewGuid.ToString("N")))
+        End If
+        Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software")
+        Assert.True(IO.Directory.Exists(IO.Path.Combine(Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH"), "LocalMachine")), "Registry nicht im eigenen Speicher")
+    End Sub
+
     ' Beide Datenbankordner auf einen neuen Temp-Ordner, Datenbanken dort durch den DatabaseService des Programms.
     Public Function UseTempData() As String
+        OwnRegistry()
         Dim strDir As String = IO.Path.Combine(IO.Path.GetTempPath(), "tellador-test-" & Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(strDir)
         With Global.tellador.My.MySettings.Default
