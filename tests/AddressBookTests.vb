@@ -109,7 +109,7 @@ Public Class AddressBookTests
         Dim f = Book()
         f.VornameTextBox.Focus() : f.VornameTextBox.Text = "Johann" : f.NachnameTextBox.Focus() : Application.DoEvents()
         Dim texts = TestUtil.AnswerDialogs(DialogResult.OK, Sub() Key(f, Keys.Control Or Keys.S))
-        Assert.Contains("DŠɱ͋ѥ", Assert.Single(texts))
+        Assert.Contains("tbSuccAdr", Assert.Single(texts))   ' die Spalte mit dem verdeckten Namen fehlt: nichts wird gespeichert
         Assert.Equal("Hans", New adraxusrDataSetTableAdapters.tbSuccAdrTableAdapter().GetData().Select("Suchbegriff = 'Muster, Hans'")(0)("Vorname"))
         Done(f)
     End Sub
