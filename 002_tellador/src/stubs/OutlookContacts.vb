@@ -31,7 +31,7 @@ Friend Module OutlookContacts
     Function Contacts(ByVal sProfile As String, ByVal sUser As String, ByVal sFolder As String) As DataTable
         Dim dt As New DataTable(sFolder)
         For Each sFile As String In Directory.GetFiles(Existing(Path.Combine(UserDir(sProfile, sUser), sFolder), sFolder), "*.txt").OrderBy(Function(f) f)
-            Dim values = File.ReadAllLines(sFile).Where(Function(l) l.IndexOf("="c) > 0 AndAlso l.Trim.Length > l.IndexOf("="c) + 1)
+            Dim values = File.ReadAllLines(sFile).Where(Function(l) l.IndexOf("="c) > 0 AndAlso l.Substring(l.IndexOf("="c) + 1).Trim.Length > 0)
             For Each sField As String In values.Select(Function(l) l.Substring(0, l.IndexOf("="c)).Trim)
                 If Not dt.Columns.Contains(sField) Then dt.Columns.Add(sField, GetType(String))
             Next
