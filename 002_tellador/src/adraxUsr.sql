@@ -31,7 +31,7 @@ CREATE TABLE tbSuccAdr (
   WeiterePLZ TEXT(20),
   WeitererOrt TEXT(50),
   WeiteresLand TEXT(50),
-  Privat YESNO DEFAULT 0,
+  Privat YESNO NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   Abteilung TEXT(50),
   Position TEXT(50),
   Vorgesetzter TEXT(50),

@@ -3,7 +3,7 @@ CREATE TABLE tbHersteller (
   HerstellerNr SMALLINT NOT NULL PRIMARY KEY, HerstellerName TEXT(50)
 );
 CREATE TABLE tbDruckForm (
-  FormNr SMALLINT NOT NULL PRIMARY KEY, FormName TEXT(20), QuerFlag YESNO DEFAULT 0, BestellNr TEXT(40), DefaultFontSize REAL
+  FormNr SMALLINT NOT NULL PRIMARY KEY, FormName TEXT(20), QuerFlag YESNO NOT NULL ON CONFLICT REPLACE DEFAULT 0, BestellNr TEXT(40), DefaultFontSize REAL
 );
 -- Lage jeder Organizerseite auf dem Blatt (mm vom Blattrand), FormSeite 0 = Vorderseite, 1 = Rueckseite
 CREATE TABLE tbDruckFormSub (
