@@ -29,7 +29,7 @@ Module DatenbankActions
         Return True
     End Function
 
-    ' Verdichten (VACUUM); mdbpath und TempPath sind hier dieselbe Datei
+    ' Verdichten (VACUUM) der Datenbank der Verbindung; SQLite verdichtet an Ort und Stelle und braucht die Pfade nicht
     Function fctCompactDatabase(ByVal strConnection As String, ByVal mdbpath As String, ByVal TempPath As String) As Boolean
         Try
             Using cn As New OleDbConnection(strConnection)
