@@ -36,17 +36,6 @@ Public Class AddressBookTests
         Return New adraxusrDataSetTableAdapters.tbSuccAdrTableAdapter().GetData().Count
     End Function
 
-    ' Oeffnet sich waehrend action ein Dialog T, fuellt fill ihn aus (und schliesst ihn)
-    Private Shared Sub WithDialog(Of T As Form)(fill As Action(Of T), action As Action)
-        Using tm As New Timer With {.Interval = 50}
-            AddHandler tm.Tick, Sub()
-                                    Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                    If d IsNot Nothing Then tm.Stop() : fill(d)
-                                End Sub
-            tm.Start() : action()
-        End Using
-    End Sub
-
     Private Shared Sub Key(f As Form, k As Keys)
         f.GetType.GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(k)})
     End Sub

@@ -16,17 +16,6 @@ Public Class ImportTests
         Return f
     End Function
 
-    ' Oeffnet sich waehrend action ein Dialog T, bedient fill ihn
-    Private Shared Sub WithDialog(Of T As Form)(fill As Action(Of T), action As Action)
-        Using tm As New Timer With {.Interval = 50}
-            AddHandler tm.Tick, Sub()
-                                    Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                    If d IsNot Nothing Then tm.Stop() : fill(d)
-                                End Sub
-            tm.Start() : action()
-        End Using
-    End Sub
-
     Private Shared Function Row(f As fmImport, field As String) As ListViewItem
         Return f.lvZuord.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = field)
     End Function

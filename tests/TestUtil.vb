@@ -47,6 +47,17 @@ Public Module TestUtil
         Return texts
     End Function
 
+    ' Oeffnet sich waehrend action ein Dialog T, bedient fill ihn (und schliesst ihn)
+    Public Sub WithDialog(Of T As Form)(ByVal fill As Action(Of T), ByVal action As Action)
+        Using tm As New Timer With {.Interval = 50}
+            AddHandler tm.Tick, Sub()
+                                    Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                    If d IsNot Nothing Then tm.Stop() : fill(d)
+                                End Sub
+            tm.Start() : action()
+        End Using
+    End Sub
+
     ' Text einer MessageBox (Monos MessageBoxForm haelt ihn in msgbox_text), sonst der Fenstertitel
     Private Function DialogText(ByVal f As Form) As String
         Dim fi = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
