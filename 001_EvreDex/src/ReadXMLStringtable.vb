@@ -1,5 +1,3 @@
-Imports System.Xml.Linq
-
 ' Texte (SQL, Dateinamen, Meldungen) aus der Stringtabelle Stringtable.xml (eingebettete Ressource)
 Public Class ReadXMLStringtable
 
