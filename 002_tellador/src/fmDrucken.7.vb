@@ -28,8 +28,12 @@ Partial Public Class fmDrucken
                     FormSeite = CByte(0)
                 End If
                 ZeilenNr = 0
-                sSQL = CStr("SELECT * FROM viDruckForm WHERE FormNr = " & liOrganizer.SelectedValue & " AND FormSubNr = " & SubSeite & " AND FormSeite = " & FormSeite)
+                sSQL = "SELECT * FROM viDruckForm WHERE FormNr = ? AND FormSubNr = ? AND FormSeite = ?"
                 FormCmd.CommandText = sSQL
+                FormCmd.Parameters.Clear()
+                FormCmd.Parameters.AddWithValue("FormNr", liOrganizer.SelectedValue)
+                FormCmd.Parameters.AddWithValue("FormSubNr", SubSeite)
+                FormCmd.Parameters.AddWithValue("FormSeite", FormSeite)
                 FormDr = FormCmd.ExecuteReader
                 Call FormDr.Read()
                 If PrintDocument1.PrinterSettings.PrintRange = PrintRange.SomePages Then

@@ -153,7 +153,8 @@ Partial Public Class fmDrucken
         Try
             tbCommand.Connection = New OleDb.OleDbConnection(My.Settings.garriMexConnectionString)
             tbCommand.Connection.Open()
-            tbCommand.CommandText = "SELECT DefaultFontSize AS Schriftgrad, QuerFlag AS Querformat FROM tbDruckForm WHERE FormNr = " & liOrganizer.SelectedValue
+            tbCommand.CommandText = "SELECT DefaultFontSize AS Schriftgrad, QuerFlag AS Querformat FROM tbDruckForm WHERE FormNr = ?"
+            tbCommand.Parameters.AddWithValue("FormNr", liOrganizer.SelectedValue)
             Dim dr As OleDb.OleDbDataReader = tbCommand.ExecuteReader(CommandBehavior.CloseConnection)
             While dr.Read()
                 sglFontSize = CSng(dr("Schriftgrad"))
@@ -263,8 +264,9 @@ Partial Public Class fmDrucken
         Try
             TbCommand.Connection = New OleDb.OleDbConnection(My.Settings.garriMexConnectionString)
             TbCommand.Connection.Open()
-            sqlCmdString = "SELECT RegisterBuchstabe AS Ltd FROM tbRegisterBuchstabe WHERE RegisterNr = " & liRegisternamen.SelectedValue & " ORDER BY RegisterBuchstabe"
+            sqlCmdString = "SELECT RegisterBuchstabe AS Ltd FROM tbRegisterBuchstabe WHERE RegisterNr = ? ORDER BY RegisterBuchstabe"
             TbCommand.CommandText = sqlCmdString
+            TbCommand.Parameters.AddWithValue("RegisterNr", liRegisternamen.SelectedValue)
             TabReader = TbCommand.ExecuteReader()
             liTabFrom.Items.Clear()
             liTabTo.Items.Clear()
