@@ -80,13 +80,14 @@ Public Class ImportTests
     <Fact>
     Public Sub ExcelSheetsAreListedReadMappedAndPreviewed()
         Dim f = Import()
-        f.pFilePathname = Path.Combine(TmpDir, "Adressen.xlsx")
-        Xlsx(f.pFilePathname, {New String() {"Kunden", "Nachname;Vorname;PLZ", "Muster;Max;01234", ";;", "Doe;Jane;99"}, New String() {"Leer", "x"}})
+        Dim file = Path.Combine(TmpDir, "Adressen.xlsx")
+        Xlsx(file, {New String() {"Kunden", "Nachname;Vorname;PLZ", "Muster;Max;01234", ";;", "Doe;Jane;99"}, New String() {"Leer", "x"}})
         Dim sheets As String = ""
-        WithDialog(Of fmImportExcel)(Sub(d)
-                                         sheets = String.Join(",", d.liSheetNames.Items.Cast(Of String)) & "/" & CType(d.dgPreview.DataSource, DataTable).Rows.Count
-                                         d.bnOK.PerformClick()
-                                     End Sub, Sub() GetType(fmImport).GetMethod("ChooseImportFile", NP).Invoke(f, Nothing))
+        Dialogs(Sub() f.bnOpen.PerformClick(), TypeFileName(file), Sub(x)
+                                                                       Dim d = CType(x, fmImportExcel)
+                                                                       sheets = String.Join(",", d.liSheetNames.Items.Cast(Of String)) & "/" & CType(d.dgPreview.DataSource, DataTable).Rows.Count
+                                                                       d.bnOK.PerformClick()
+                                                                   End Sub)
         Assert.Equal("Kunden,Leer/2", sheets)
         Assert.EndsWith("Adressen.xlsx | Kunden", f.txImportPath.Text)
         Assert.Equal("Nachname=Nachname,Vorname=Vorname", Mapped(f))
@@ -112,8 +113,13 @@ Public Class ImportTests
         d.bnOK.PerformClick()
         Assert.True(f.pSettingsChanged)
         Assert.Contains("Format=Delimited(;)", File.ReadAllText(Path.Combine(TmpDir, "schema.ini")))
-        ' the text extensions in ChooseImportFile are hidden strings: a .csv is refused there
-        Assert.Equal({R.strMsgFileTypeNotSupported}, TestUtil.AnswerDialogs(DialogResult.OK, Sub() GetType(fmImport).GetMethod("ChooseImportFile", NP).Invoke(f, Nothing)))
+        ' the text extensions in ChooseImportFile are hidden strings: a .csv chosen in the file dialog is refused there
+        Dim texts As New List(Of String)
+        Dialogs(Sub() f.bnOpen.PerformClick(), TypeFileName(f.pFilePathname), Sub(m)
+                                                                                   texts.Add(DialogText(m))
+                                                                                   m.DialogResult = DialogResult.OK
+                                                                               End Sub)
+        Assert.Equal({R.strMsgFileTypeNotSupported}, texts)
     End Sub
 
     <Fact>

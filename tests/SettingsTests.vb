@@ -19,20 +19,6 @@ Public Class SettingsTests
         booRestartErforderlich = False
     End Sub
 
-    ' Wie AnswerDialogs, doch jeder neue modale Dialog bekommt der Reihe nach seinen eigenen Schritt (Datei- und Ordnerdialoge)
-    Private Shared Sub Dialogs(ByVal action As Action, ParamArray steps() As Action(Of Form))
-        Dim known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)), i As Integer
-        Using t As New Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                       If f.Modal AndAlso known.Add(f) Then steps(i)(f) : i += 1
-                                   Next
-                               End Sub
-            t.Start()
-            action()
-        End Using
-    End Sub
-
     Private Function NewFolder(ByVal withDb As String) As String
         NewFolder = IO.Directory.CreateDirectory(IO.Path.Combine(dir, Guid.NewGuid.ToString("N"))).FullName
         If withDb <> "" Then IO.File.Copy(IO.Path.Combine(dir, db), IO.Path.Combine(NewFolder, withDb))
@@ -73,10 +59,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub OpensAnotherDatabaseFile()
         Dim other = IO.Path.Combine(NewFolder("andere.mdb"), "andere.mdb")
-        Dialogs(Sub() fm.bnBrowse.PerformClick(), Sub(d)
-                                                      d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = other
-                                                      d.AcceptButton.PerformClick()
-                                                  End Sub)
+        Dialogs(Sub() fm.bnBrowse.PerformClick(), TypeFileName(other))
         Assert.Equal(other, IO.Path.Combine(S.adraxUsrDBDir, S.adraxUsrDBName))
         Assert.True(booRestartErforderlich)
     End Sub

@@ -47,6 +47,28 @@ Public Module TestUtil
         Return texts
     End Function
 
+    ' Wie AnswerDialogs, doch jeder neue modale Dialog bekommt der Reihe nach seinen eigenen Schritt (Datei- und Ordnerdialoge)
+    Public Sub Dialogs(ByVal action As Action, ParamArray steps() As Action(Of Form))
+        Dim known As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)), i As Integer
+        Using t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If f.Modal AndAlso known.Add(f) Then steps(i)(f) : i += 1
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+    End Sub
+
+    ' Schritt fuer Monos Dateidialog: Pfad ins Dateinamenfeld tippen, dann sein OK-Knopf
+    Public Function TypeFileName(ByVal file As String) As Action(Of Form)
+        Return Sub(d)
+                   d.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                   d.AcceptButton.PerformClick()
+               End Sub
+    End Function
+
     ' Oeffnet sich waehrend action ein Dialog T, bedient fill ihn (und schliesst ihn)
     Public Sub WithDialog(Of T As Form)(ByVal fill As Action(Of T), ByVal action As Action)
         Using tm As New Timer With {.Interval = 50}
@@ -59,7 +81,7 @@ Public Module TestUtil
     End Sub
 
     ' Text einer MessageBox (Monos MessageBoxForm haelt ihn in msgbox_text), sonst der Fenstertitel
-    Private Function DialogText(ByVal f As Form) As String
+    Public Function DialogText(ByVal f As Form) As String
         Dim fi = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         If fi IsNot Nothing Then Return CStr(fi.GetValue(f))
         Return f.Name

@@ -24,8 +24,8 @@ Partial Public Class fmImport
                 .Multiselect = False
                 .InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
                 .Filter = "Comma Seperated Text Files (*.csv)|*.csv;*.txt;*.dat"
-                .Filter += "|Excel Workbook (*.xlsx)|*.xlsx|Excel 97-2003-Worksheet (*.xls)|*.xls|"
-                .Filter += "All Files (*.*)|*.*"
+                .Filter += "|Excel Workbook (*.xlsx)|*.xlsx|Excel 97-2003-Worksheet (*.xls)|*.xls"
+                .Filter += "|All Files (*.*)|*.*"
                 .FileName = ""
                 .AddExtension = True
                 .SupportMultiDottedExtensions = True
