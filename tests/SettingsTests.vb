@@ -93,4 +93,19 @@ Public Class SettingsTests
         Assert.Equal(String.Format(Global.a.b.c.Resources.strMsgDBCompactSuccess, S.adraxUsrDBDir & "\" & db), texts.Single)
     End Sub
 
+    <Fact>
+    Public Sub SavedSettingsReadBackWithTheirDefaultsAndAChange()
+        Dim saved As New Global.tellador.My.MySettings      ' a session that changed one setting
+        saved.PrintNameCheck = "True"
+        saved.Save()                                        ' as at the program's end
+        Dim read As New Global.tellador.My.MySettings       ' the next start reads the file
+        Try
+            Assert.Equal({"adraxusr.mdb", "-1", "True"}, {read.adraxUsrDBName, read.DuplexModus, read.PrintNameCheck})
+            Assert.Equal(Drawing.Color.Black, read.Color)
+            Assert.Equal(New Drawing.Font("Arial", 8), read.Font)
+        Finally
+            saved.Reset()
+        End Try
+    End Sub
+
 End Class

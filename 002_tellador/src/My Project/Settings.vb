@@ -8,6 +8,14 @@ Namespace My
             SetConnectionStrings()
         End Sub
 
+        ' Mono schreibt eine Einstellung, die in der Sitzung nie gesetzt wurde, leer in die Datei:
+        ' vor dem Speichern bekommt darum jede ihren aktuellen Wert.
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each p As System.Configuration.SettingsProperty In Me.Properties
+                Me(p.Name) = Me(p.Name)
+            Next
+        End Sub
+
         Friend Sub SetConnectionStrings()
             Dim strDataDir As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "tellador")
             If Me.adraxUsrDBDir.Length = 0 Then Me.adraxUsrDBDir = strDataDir
