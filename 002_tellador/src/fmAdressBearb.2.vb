@@ -62,6 +62,7 @@ Partial Public Class fmAdressBearb
             TabPageMisc.BackColor = Me.BackColor
 
             Me.TbSuccAdrTableAdapter.Fill(Me.adraxUsrDataSet.tbSuccAdr)
+            Call NurGeaenderteZurueckschreiben()
 
             bAddingNew = False
             Call SetButtons()
@@ -85,6 +86,31 @@ Partial Public Class fmAdressBearb
             Me.Close()
         End Try
 
+    End Sub
+
+    ' Mono schreibt beim Validieren jeden gebundenen Wert in die Zeile zurueck, auch unveraenderte (die Zeile gilt dann als
+    ' geaendert, ein leeres Datum wird 01.01.0001): wie unter .NET nur zurueckschreiben, was sich seit dem Anzeigen geaendert hat
+    Private pDicAngezeigt As New Dictionary(Of Binding, Object)
+
+    Private Sub NurGeaenderteZurueckschreiben()
+        For Each b As Binding In Me.BindingContext(Me.TbSuccAdrBindingSource).Bindings
+            b.FormattingEnabled = True   ' Mono uebergeht es im Konstruktor und meldet BindingComplete nur damit
+            b.DataSourceUpdateMode = DataSourceUpdateMode.Never
+            pDicAngezeigt(b) = CallByName(b.Control, b.PropertyName, CallType.Get)
+            AddHandler b.BindingComplete, AddressOf Bindung_Abgeglichen
+            AddHandler b.Control.Validating, AddressOf GebundenesFeld_Validating
+        Next
+    End Sub
+
+    ' Nach jedem Anzeigen oder Zurueckschreiben: diesen Wert zeigt das Feld unveraendert
+    Private Sub Bindung_Abgeglichen(ByVal sender As Object, ByVal e As BindingCompleteEventArgs)
+        pDicAngezeigt(e.Binding) = CallByName(e.Binding.Control, e.Binding.PropertyName, CallType.Get)
+    End Sub
+
+    Private Sub GebundenesFeld_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        For Each b As Binding In CType(sender, Control).DataBindings
+            If Not Object.Equals(CallByName(b.Control, b.PropertyName, CallType.Get), pDicAngezeigt(b)) Then b.WriteValue()
+        Next
     End Sub
 
     ' Positionieren im tbSuccAdr: nach Suchbegriff sortiert auf den ersten Eintrag
