@@ -126,6 +126,24 @@ Public Class AddressBookTests
     End Sub
 
     <Fact>
+    Public Sub OpenBrowseAndCloseAsksNothing()
+        Dim f = Book()
+        f.TSMoveNextItem.PerformClick() : f.TSMoveLastItem.PerformClick() : Application.DoEvents()
+        Assert.Empty(TestUtil.AnswerDialogs(DialogResult.Cancel, Sub() f.Close()))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAfterVisitingFieldsIsSavedAndCloseAsksNothing()
+        Dim f = Book()
+        f.VornameTextBox.Focus() : f.NachnameTextBox.Focus() : Application.DoEvents()
+        f.TSMoveNextItem.PerformClick() : f.DataGridView1.Focus() : Application.DoEvents()
+        TestUtil.AnswerDialogs(DialogResult.Yes, Sub() Key(f, Keys.Control Or Keys.D))
+        Assert.Empty(TestUtil.AnswerDialogs(DialogResult.OK, Sub() f.TSSaveItem.PerformClick()))
+        Assert.Equal(2, DbCount())
+        Assert.Empty(TestUtil.AnswerDialogs(DialogResult.Cancel, Sub() f.Close()))
+    End Sub
+
+    <Fact>
     Public Sub FilterByTextNumberQuoteAndShowAll()
         Dim f = Book()
         For Each t In {"muster", "12345", "O'Brien"}
