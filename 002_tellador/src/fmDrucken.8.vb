@@ -118,12 +118,12 @@ Partial Public Class fmDrucken
         Dim CopyCount As Integer
         Dim MyPrntDlg As PrintDialog
         MyPrntDlg = PrintDialog1
+        'Disable "Current page" radio button from printing (before "Some pages": under Mono it switches the same button)
+        MyPrntDlg.AllowCurrentPage = False
         'Enable "Some pages" radio button
         MyPrntDlg.AllowSomePages = True
         'Disable "Selection" radio button from printing
         MyPrntDlg.AllowSelection = False
-        'Disable "Current page" radio button from printing
-        MyPrntDlg.AllowCurrentPage = False
         'Display network, copy and print to file buttons on printer dialog
         MyPrntDlg.AllowPrintToFile = True
         'Set All pages radio button
