@@ -70,6 +70,11 @@ Partial Public Class fmDrucken
             .SetDesktopLocation(20, 20)
             .PrintPreviewControl.Zoom = 1
             bPrintToPaper = False
+            'Monos Vorschau kann ein in BeginPrint abgebrochenes Dokument nicht zeigen: erst probeweise rendern, ohne Seite keine Vorschau
+            Dim pProbe As New Printing.PreviewPrintController
+            PrintDocument1.PrintController = pProbe
+            PrintDocument1.Print()
+            If pProbe.GetPreviewPageInfo.Length = 0 Then Exit Sub
             Select Case .ShowDialog
                 Case Windows.Forms.DialogResult.OK
                     Me.PrintDocument1.PrintController = New Printing.StandardPrintController
