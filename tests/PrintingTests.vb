@@ -34,6 +34,23 @@ Public Class PrintingTests
         Return c.GetPreviewPageInfo()
     End Function
 
+    ' Drucken-Knopf: in Monos Druckdialog, wenn von gegeben, "Seiten" von bis gewaehlt (nur wenn waehlbar), dann OK;
+    ' weitere Meldungen mit OK beantwortet. Liefert deren Texte
+    Private Function Drucken(f As fmDrucken, Optional von As String = Nothing, Optional bis As String = Nothing) As List(Of String)
+        Dim texte As List(Of String) = Nothing
+        TestUtil.WithDialog(Of Form)(Sub(d)
+                                         Dim bereich = d.Controls.OfType(Of GroupBox).Single(Function(g) g.Controls.OfType(Of RadioButton).Any)
+                                         Dim seiten = bereich.Controls.OfType(Of RadioButton)()(1) ' Alle, Seiten, Auswahl
+                                         If von IsNot Nothing AndAlso seiten.Enabled Then
+                                             seiten.PerformClick()
+                                             bereich.Controls.OfType(Of TextBox)()(0).Text = von
+                                             bereich.Controls.OfType(Of TextBox)()(1).Text = bis
+                                         End If
+                                         d.AcceptButton.PerformClick()
+                                     End Sub, Sub() texte = TestUtil.AnswerDialogs(DialogResult.OK, Sub() f.bnPrint.PerformClick()))
+        Return texte
+    End Function
+
     ' Die geschriebenen Druckzeilen: SeitenNr, XPos, Text
     Private Function Zeilen() As List(Of String())
         Return IO.File.ReadAllLines(IO.Path.Combine(strDir, "druck.txt")).Select(Function(l) l.Split(ControlChars.Tab)).
@@ -60,6 +77,27 @@ Public Class PrintingTests
         Assert.Equal(2, Rendern(f).Length)
         Dim texte = Zeilen().Select(Function(w) w(2)).ToList
         Assert.Contains("Becker", texte) : Assert.Contains("Müller", texte) : Assert.DoesNotContain("Albers", texte)
+    End Sub
+
+    <Fact>
+    Public Sub DruckenNachAbgelehntemBereich()
+        Dim f = Fenster()
+        f.liTabFrom.SelectedItem = "C" : f.liTabTo.SelectedItem = "D"
+        Assert.Contains(a.b.c.Resources.strMsgNoMatchingRecords, Drucken(f))
+        f.rbRangeFull.Checked = True
+        Assert.DoesNotContain(a.b.c.Resources.strMsgNoMatchingRecords, Drucken(f))
+        Assert.Equal({"1", "2", "3", "4", "5"}, Zeilen().Select(Function(w) w(0)).Distinct)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SeitenZweiBisDreiAusDemDruckdialog()
+        Dim f = Fenster()
+        Drucken(f, "2", "3")
+        Dim z = Zeilen()
+        Assert.Equal({"2", "3"}, z.Select(Function(w) w(0)).Distinct)
+        Assert.Equal({"Becker", "Müller"}, z.Select(Function(w) w(2)).Where(Function(t) Namen.Contains(t)))
+        f.Close()
     End Sub
 
     <Theory>

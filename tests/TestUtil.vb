@@ -69,11 +69,11 @@ Public Module TestUtil
                End Sub
     End Function
 
-    ' Oeffnet sich waehrend action ein Dialog T, bedient fill ihn (und schliesst ihn)
+    ' Oeffnet sich waehrend action ein Dialog T (modal), bedient fill ihn (und schliesst ihn)
     Public Sub WithDialog(Of T As Form)(ByVal fill As Action(Of T), ByVal action As Action)
         Using tm As New Timer With {.Interval = 50}
             AddHandler tm.Tick, Sub()
-                                    Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                    Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible AndAlso x.Modal)
                                     If d IsNot Nothing Then tm.Stop() : fill(d)
                                 End Sub
             tm.Start() : action()
