@@ -75,6 +75,10 @@ Partial Public Class fmDrucken
             PrintDocument1.PrintController = pProbe
             PrintDocument1.Print()
             If pProbe.GetPreviewPageInfo.Length = 0 Then Exit Sub
+            For Each tb As ToolBar In .Controls.OfType(Of ToolBar)()
+                RemoveHandler tb.ButtonClick, AddressOf VorschauDrucken
+                AddHandler tb.ButtonClick, AddressOf VorschauDrucken
+            Next
             Select Case .ShowDialog
                 Case Windows.Forms.DialogResult.OK
                     Me.PrintDocument1.PrintController = New Printing.StandardPrintController
@@ -82,6 +86,11 @@ Partial Public Class fmDrucken
                     Exit Select
             End Select
         End With
+    End Sub
+
+    'Monos Vorschau (ToolBar statt ToolStrip) druckt mit ihrem Drucken-Knopf (Tag 0) nicht selbst: er schliesst sie mit OK, he druckt dann
+    Private Sub VorschauDrucken(ByVal sender As Object, ByVal e As ToolBarButtonClickEventArgs)
+        If TypeOf e.Button.Tag Is Integer AndAlso CInt(e.Button.Tag) = 0 Then PrintPreviewDialog1.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub hf(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageSetupToolStripMenuItem.Click
