@@ -82,7 +82,9 @@ Public Class PrintingTests
     <Fact>
     Public Sub DruckenNachAbgelehntemBereich()
         Dim f = Fenster()
-        f.liTabFrom.SelectedItem = "C" : f.liTabTo.SelectedItem = "D"
+        f.rbRangeSelect.Focus() : f.rbRangeSelect.PerformClick() : Application.DoEvents()  ' wie mit der Maus: Bereich, von C, bis D
+        f.liTabFrom.Focus() : Application.DoEvents() : f.liTabFrom.SelectedItem = "C"
+        f.liTabTo.Focus() : Application.DoEvents() : f.liTabTo.SelectedItem = "D"
         Assert.Contains(a.b.c.Resources.strMsgNoMatchingRecords, Drucken(f))
         f.rbRangeFull.Checked = True
         Assert.DoesNotContain(a.b.c.Resources.strMsgNoMatchingRecords, Drucken(f))

@@ -25,8 +25,17 @@ Partial Public Class fmDrucken
         suFillTabList()
     End Sub
 
+    'Mono meldet Enter bei jedem Fokuswechsel innerhalb der Gruppe (Leave nur beim Verlassen): nur beim Betreten neu fuellen
+    Private bRangeEntered As Boolean
+
     Private Sub GroupBoxRange_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBoxRange.Enter
+        If bRangeEntered Then Exit Sub
+        bRangeEntered = True
         suFillTabList()
+    End Sub
+
+    Private Sub GroupBoxRange_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupBoxRange.Leave
+        bRangeEntered = False
     End Sub
 
     Private Sub GroupBoxRange_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles GroupBoxRange.Validating
