@@ -172,8 +172,8 @@ Partial Public Class fmDrucken
 
 
         If Not gr() Then
-            'Mono ruft EndPrint nach einem Abbruch in BeginPrint nicht auf: die Druckdatei hier schliessen
-            swFlatFile.Close() : swFlatFile = Nothing
+            'Mono ruft EndPrint nach einem Abbruch in BeginPrint nicht auf: dessen Aufraeumen (Druckdatei, Verbindungen, Fortschritt) hier
+            hd(sender, e)
             MsgBox(My.Resources.strMsgNoMatchingRecords)
             e.Cancel = True
             Exit Sub
