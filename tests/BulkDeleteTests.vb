@@ -39,15 +39,15 @@ Public Class BulkDeleteTests
         f.Close()
     End Sub
 
-    ' Die verdeckten Literale des Filters ergeben einen fehlerhaften Ausdruck: der Benutzer sieht die Fehlermeldung, alle Zeilen bleiben
     <Fact>
-    Public Sub FilterShowsTheExpressionErrorAndShowAllClearsIt()
+    Public Sub FilterByTextNumberQuoteAndShowAll()
         AddressBookTests.Seed()
         Dim f = Open()
-        f.ToolStripFilterComboBox.Text = "Zeta AG"
-        Dim texts = TestUtil.AnswerDialogs(DialogResult.OK, Sub() f.ToolStripFilterButton.PerformClick())
-        Assert.Contains("Zeta", Assert.Single(texts))
-        Assert.Equal(3, f.DataGridView1.Rows.Count)
+        For Each t In {"Zeta AG", "12345", "O'Brien"}
+            f.ToolStripFilterComboBox.Text = t
+            Assert.Empty(TestUtil.AnswerDialogs(DialogResult.OK, Sub() f.ToolStripFilterButton.PerformClick()))
+            Assert.Equal(1, f.TbSuccAdrBindingSource.Count)
+        Next
         f.ToolStripShowAllButton.PerformClick()
         Assert.Equal("", f.ToolStripFilterComboBox.Text)
         Assert.Equal(3, f.TbSuccAdrBindingSource.Count)

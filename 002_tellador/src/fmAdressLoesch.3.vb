@@ -22,14 +22,14 @@ Partial Public Class fmAdressLoesch
             Select Case datc.DataType.Name
                 Case "String"
                     If count > 0 Then
-                        sb.Append("' OR ")
+                        sb.Append(" OR ")
                     End If
-                    sb.Append(datc.ColumnName & " LIKE '" & f.Trim.Replace("$", "").Replace("+", "") & "'")
+                    sb.Append(datc.ColumnName & " LIKE '" & f.Trim.Replace("$", "").Replace("+", "").Replace("'", "''") & "'")
                     count += 1
                 Case Else
                     If IsNumeric(f) Then
                         If count > 0 Then
-                            sb.Append("' OR ")
+                            sb.Append(" OR ")
                         End If
                         sb.Append(datc.ColumnName & " = " & f)
                         count += 1
