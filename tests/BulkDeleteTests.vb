@@ -23,9 +23,16 @@ Public Class BulkDeleteTests
         Dim f = Open()
         Assert.Equal({String.Format(R.strConfirmDeleteMultiQuest, vbCrLf)}, Delete(f, DialogResult.Yes))
         f.TbSuccAdrBindingNavigatorSaveItem.PerformClick()
-        f.Close()
+        ' the last address is deleted elsewhere meanwhile: its deletion here fails to save on closing, so the form stays open
+        Dim ta As New adraxusrDataSetTableAdapters.tbSuccAdrTableAdapter(), t = ta.GetData()
+        t(0).Delete() : ta.Update(t)
+        f.DataGridView1.Rows(0).Selected = True
+        TestUtil.AnswerDialogs(DialogResult.Yes, Sub() f.BindingNavigatorDeleteCustomItem.PerformClick())
+        Assert.Equal(2, TestUtil.AnswerDialogs(DialogResult.Yes, Sub() f.Close()).Count)
+        Assert.True(f.Visible)
+        TestUtil.AnswerDialogs(DialogResult.No, Sub() f.Close())
         f = Open()
-        Assert.Equal(1, f.DataGridView1.Rows.Count)
+        Assert.Equal(0, f.DataGridView1.Rows.Count)
         f.Close()
     End Sub
 

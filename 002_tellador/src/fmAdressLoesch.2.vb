@@ -3,6 +3,7 @@ Partial Public Class fmAdressLoesch
 
     Private Sub TbSuccAdrBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbSuccAdrBindingNavigatorSaveItem.Click
 
+        Me.bUpdateOK = False
         Try
             Me.Validate()
             Me.TbSuccAdrBindingSource.EndEdit()
