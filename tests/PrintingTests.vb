@@ -148,7 +148,14 @@ Public Class PrintingTests
         Assert.Equal("Standard", h.liHersteller.GetItemText(h.liHersteller.Items(0)))
         h.liHersteller.SelectedIndex = -1 : h.liHersteller.SelectedIndex = 0
         Assert.Equal("1", Global.tellador.My.MySettings.Default.HerstellerNr)
-        h.Close()
+        h.bnClose.PerformClick()
+        ' Abbrechen stellt die vorige Wahl wieder her
+        Global.tellador.My.MySettings.Default.HerstellerNr = ""
+        h = New fmHersteller
+        h.Show() : Application.DoEvents()
+        h.liHersteller.SelectedIndex = -1 : h.liHersteller.SelectedIndex = 0
+        h.bnCancel.PerformClick()
+        Assert.Equal("", Global.tellador.My.MySettings.Default.HerstellerNr)
     End Sub
 
 End Class

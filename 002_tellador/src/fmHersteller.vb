@@ -1,9 +1,11 @@
 Public Class fmHersteller
     Dim bLoad As Boolean
+    Dim sHerstellerNr As String
 
 
     Private Sub fmHersteller_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         bLoad = True
+        sHerstellerNr = My.Settings.HerstellerNr
         Me.TbHerstellerTableAdapter.Fill(Me.GarrimexDataSet.tbHersteller)
         Me.liHersteller.Focus()
         Try
@@ -28,6 +30,7 @@ Public Class fmHersteller
     End Sub
 
     Private Sub bnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnCancel.Click
+        My.Settings.HerstellerNr = sHerstellerNr
         Me.Close()
     End Sub
 
