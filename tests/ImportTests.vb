@@ -134,6 +134,9 @@ Public Class ImportTests
         Assert.Equal("Firma=Firma,Vorname=Vorname,Email2Adresse=E-Mail-Adresse", Mapped(f))
         f.bnStandardZuordnung.PerformClick()
         Assert.Equal("Firma=Firma,Nachname=Nachname,Vorname=Vorname", Mapped(f))
+        Dim fileDrag As New DragEventArgs(New DataObject(DataFormats.FileDrop, {"adr.csv"}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
+        GetType(Control).GetMethod("OnDragEnter", NP).Invoke(f.lvImport, {fileDrag})   ' a file from the desktop is no list item
+        Assert.Equal(DragDropEffects.None, fileDrag.Effect)
         f.bnZuordLoesch.PerformClick()
         Assert.Equal("", Mapped(f))
     End Sub

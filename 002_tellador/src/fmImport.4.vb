@@ -96,7 +96,7 @@ Partial Public Class fmImport
 
     Private Sub Drag1(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles lvImport.DragEnter
         Dim Item As ListViewItem = CType(e.Data.GetData(GetType(ListViewItem)), ListViewItem)
-        If Item.SubItems.Count > 1 AndAlso Item.SubItems(1).Text.Length > 0 Then
+        If Item IsNot Nothing AndAlso Item.SubItems.Count > 1 AndAlso Item.SubItems(1).Text.Length > 0 Then
             e.Effect = DragDropEffects.All
         Else
             e.Effect = DragDropEffects.None
