@@ -102,9 +102,16 @@ Public Class ImportTests
     <Fact>
     Public Sub TextFileIsReadWithItsSettingsButRefusedByTheHiddenExtensions()
         Dim f = Import()
+        f.pFilePathname = Path.Combine(TmpDir, "adr.txt")
+        File.WriteAllText(f.pFilePathname, "Nachname" & vbTab & "Vorname" & vbCrLf & "Muster" & vbTab & "Max" & vbCrLf)
+        Dim d = Global.tellador.My.MyProject.Forms.fmImportText
+        d.Show() : Application.DoEvents()
+        Assert.Equal("TabDelimited", d.liFormat.SelectedItem)    ' detected from the first line: two columns
+        Assert.True(d.bnOK.Enabled)
+        d.bnCancel.PerformClick()
         f.pFilePathname = Path.Combine(TmpDir, "adr.csv")
         File.WriteAllText(f.pFilePathname, "Nachname;Vorname;Ort" & vbCrLf & "Müller;""Max; jun."";Köln" & vbCrLf, Text.Encoding.GetEncoding(1252))
-        Dim d = Global.tellador.My.MyProject.Forms.fmImportText
+        d = Global.tellador.My.MyProject.Forms.fmImportText
         d.Show() : Application.DoEvents()
         Assert.False(d.bnOK.Enabled)                         ' one column until the delimiter is set
         d.cbDelimiter.Text = ";"

@@ -62,9 +62,10 @@ Public Class fmImportText
 
             Select Case i
                 Case 0
-                    If lsLine.Contains(Chr(8)) Then
+                    If fmImport.txImportPath.Text.Length > 0 Then Exit Select ' keep the format and delimiter preselected in subLoad
+                    If lsLine.Contains(vbTab) Then
                         liFormat.SelectedIndex = liFormat.FindStringExact("TabDelimited") ' tabulator-delimited
-                        cbDelimiter.Text = Chr(8)
+                        cbDelimiter.Text = vbTab
                     ElseIf lsLine.Contains("}") Then
                         liFormat.SelectedIndex = liFormat.FindStringExact("Delimited") ' curly brackets
                         cbDelimiter.Text = "}"
