@@ -34,9 +34,9 @@ Public Class PrintingTests
         Return c.GetPreviewPageInfo()
     End Function
 
-    ' Drucken-Knopf: in Monos Druckdialog, wenn von gegeben, "Seiten" von bis gewaehlt (nur wenn waehlbar), dann OK;
+    ' Drucken-Knopf: in Monos Druckdialog, wenn von gegeben, "Seiten" von bis gewaehlt (nur wenn waehlbar), die Kopien, dann OK;
     ' weitere Meldungen mit OK beantwortet. Liefert deren Texte
-    Private Function Drucken(f As fmDrucken, Optional von As String = Nothing, Optional bis As String = Nothing) As List(Of String)
+    Private Function Drucken(f As fmDrucken, Optional von As String = Nothing, Optional bis As String = Nothing, Optional kopien As Integer = 1) As List(Of String)
         Dim texte As List(Of String) = Nothing
         TestUtil.WithDialog(Of Form)(Sub(d)
                                          Dim bereich = d.Controls.OfType(Of GroupBox).Single(Function(g) g.Controls.OfType(Of RadioButton).Any)
@@ -46,6 +46,7 @@ Public Class PrintingTests
                                              bereich.Controls.OfType(Of TextBox)()(0).Text = von
                                              bereich.Controls.OfType(Of TextBox)()(1).Text = bis
                                          End If
+                                         d.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.OfType(Of NumericUpDown)).Single.Value = kopien
                                          d.AcceptButton.PerformClick()
                                      End Sub, Sub() texte = TestUtil.AnswerDialogs(DialogResult.OK, Sub() f.bnPrint.PerformClick()))
         Return texte
@@ -95,7 +96,8 @@ Public Class PrintingTests
     <Fact>
     Public Sub SeitenZweiBisDreiAusDemDruckdialog()
         Dim f = Fenster()
-        Drucken(f, "2", "3")
+        Drucken(f, "2", "3", 2)
+        Assert.Equal(2S, f.PrintDocument1.PrinterSettings.Copies)
         Dim z = Zeilen()
         Assert.Equal({"2", "3"}, z.Select(Function(w) w(0)).Distinct)
         Assert.Equal({"Becker", "Müller"}, z.Select(Function(w) w(2)).Where(Function(t) Namen.Contains(t)))

@@ -149,8 +149,8 @@ Partial Public Class fmDrucken
         bPrintToPaper = True
         Select Case MyPrntDlg.ShowDialog
             Case Windows.Forms.DialogResult.OK
-                'Set number of copies to appear in dialog box
-                CopyCount = 1
+                'Number of copies chosen in the dialog box
+                CopyCount = MyPrntDlg.PrinterSettings.Copies
                 MyPrntDlg.PrinterSettings.Copies = CopyCount
                 PrintDocument1.PrintController = New Printing.StandardPrintController
                 PrintDocument1.Print()
