@@ -68,6 +68,18 @@ Public Class PrintingTests
         Assert.Contains(z, Function(w) w(0) = "4" AndAlso w(2) = "O")
         Assert.Contains(z, Function(w) w(0) = "1" AndAlso w(2) = a.b.c.Resources.lbFirma & Chr(247) & "Arndt GmbH")
         Assert.Contains(z, Function(w) w(0) = "3" AndAlso w(2).StartsWith(a.b.c.Resources.lbName) AndAlso w(2).Contains("Müller"))
+        ' ein Formular ohne Seitenlagen: der Druck endet (ohne Meldung)
+        Dim cn = CType(Activator.CreateInstance(GetType(fmDrucken).Assembly.GetType("System.Data.OleDb.OleDbConnection"), Global.tellador.My.MySettings.Default.garriMexConnectionString), Data.Common.DbConnection)
+        cn.Open()
+        For Each befehl In {"INSERT INTO tbDruckForm VALUES (?, 'Leer', 0, '-', 8)", "INSERT INTO tbHerstellerDruckform VALUES (1, ?)"}
+            Dim c = cn.CreateCommand, p = c.CreateParameter
+            c.CommandText = befehl : p.Value = 2 : c.Parameters.Add(p) : c.ExecuteNonQuery()
+        Next
+        cn.Close()
+        f = New fmDrucken
+        f.Show() : Application.DoEvents()
+        f.liOrganizer.SelectedValue = 2S
+        Rendern(f)
     End Sub
 
     <Fact>

@@ -56,6 +56,11 @@ Partial Public Class fmDrucken
                             Exit Function
                         End If
                     End If
+                    If SubSeite = 1 And FormSeite = 0 Then 'Formular ohne erste Seitenlage: nichts zu drucken
+                        FormDr.Close()
+                        Drucken = False
+                        Exit Function
+                    End If
                     If bDuplex Then
                         SeitenNr += 2
                     Else
