@@ -162,8 +162,12 @@ Public Class fmEinstellungen
                             booRestartErforderlich = True
                         Catch excp As System.IO.IOException
                             MsgBox(Err.Number & vbTab & Err.Description & vbTab & vbCr & String.Format(My.Resources.strMsgCopyError, My.Settings.adraxUsrDBName))
+                            e.Cancel = True
+                            txDBPath.Undo()
                         Catch excp As Exception
                             MsgBox(Err.Number & vbTab & Err.Description)
+                            e.Cancel = True
+                            txDBPath.Undo()
                         End Try
                     End If
                 End If
